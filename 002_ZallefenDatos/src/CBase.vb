@@ -12,7 +12,7 @@ Public Class CBase
     ''' </summary>
     Public Function GrabarEnBase(ByVal strConsulta As String) As Boolean
         Try
-            Dim FaConexion As String = "Data Source=bases\zallefen.db;Version=3; Password=DB_PASSWORD_PLACEHOLDER;"
+            Dim FaConexion As String = "Data Source=bases/zallefen.db;Version=3; Password=DB_PASSWORD_PLACEHOLDER;"
             Dim cnn As New SQLiteConnection
             cnn.ConnectionString = FaConexion
             cnn.Open()
@@ -37,7 +37,7 @@ Public Class CBase
     ''' </summary>
     Public Function GrabarEnSincro(ByVal strConsulta As String) As Boolean
         Try
-            Dim FaConexion As String = "Data Source=temp\sincro.db;Version=3;"
+            Dim FaConexion As String = "Data Source=temp/sincro.db;Version=3;"
             Dim cnn As New SQLiteConnection
             cnn.ConnectionString = FaConexion
             cnn.Open()
@@ -67,7 +67,7 @@ Public Class CBase
     ''' </summary>
     Private Function QuitarPassword()
         Try
-            Dim FaConexion As String = "Data Source=temp\sincro.db;Version=3;"
+            Dim FaConexion As String = "Data Source=temp/sincro.db;Version=3;"
             FaConexion = FaConexion & "Password=DB_PASSWORD_PLACEHOLDER;"
             Dim cnn As New SQLiteConnection
             cnn.ConnectionString = FaConexion
@@ -93,16 +93,16 @@ Public Class CBase
 
         ' A key other than these four returns Nothing.
         If xfTipo = "usuario" Then
-            Return "Data Source=bases\zallefen.db;Version=3; Password=DB_PASSWORD_PLACEHOLDER;"
+            Return "Data Source=bases/zallefen.db;Version=3; Password=DB_PASSWORD_PLACEHOLDER;"
 
         ElseIf xfTipo = "leyes" Then
-            Return "Data Source=bases\info.db;Version=3;"
+            Return "Data Source=bases/info.db;Version=3;"
 
         ElseIf xfTipo = "modcct" Then
-            Return "Data Source=bases\modcct.db;Version=3;"
+            Return "Data Source=bases/modcct.db;Version=3;"
 
         ElseIf xfTipo = "sincro" Then
-            Return "Data Source=temp\sincro.db;Version=3;"
+            Return "Data Source=temp/sincro.db;Version=3;"
 
         End If
 

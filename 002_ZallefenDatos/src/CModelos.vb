@@ -9,45 +9,45 @@ Public Class CModelos
         If Not Directory.Exists("modelos") Then
             FileIO.FileSystem.CreateDirectory("modelos")
         End If
-        If Not Directory.Exists("modelos\cedulas") Then
-            FileIO.FileSystem.CreateDirectory("modelos\cedulas")
+        If Not Directory.Exists("modelos/cedulas") Then
+            FileIO.FileSystem.CreateDirectory("modelos/cedulas")
         End If
-        If Not Directory.Exists("modelos\civilcomercial") Then
-            FileIO.FileSystem.CreateDirectory("modelos\civilcomercial")
+        If Not Directory.Exists("modelos/civilcomercial") Then
+            FileIO.FileSystem.CreateDirectory("modelos/civilcomercial")
         End If
-        If Not Directory.Exists("modelos\civilcomercial") Then
-            FileIO.FileSystem.CreateDirectory("modelos\civilcomercial")
+        If Not Directory.Exists("modelos/civilcomercial") Then
+            FileIO.FileSystem.CreateDirectory("modelos/civilcomercial")
         End If
-        If Not Directory.Exists("modelos\contenciosoadministrativo") Then
-            FileIO.FileSystem.CreateDirectory("modelos\contenciosoadministrativo")
+        If Not Directory.Exists("modelos/contenciosoadministrativo") Then
+            FileIO.FileSystem.CreateDirectory("modelos/contenciosoadministrativo")
         End If
-        If Not Directory.Exists("modelos\electoral") Then
-            FileIO.FileSystem.CreateDirectory("modelos\electoral")
+        If Not Directory.Exists("modelos/electoral") Then
+            FileIO.FileSystem.CreateDirectory("modelos/electoral")
         End If
-        If Not Directory.Exists("modelos\familia") Then
-            FileIO.FileSystem.CreateDirectory("modelos\familia")
+        If Not Directory.Exists("modelos/familia") Then
+            FileIO.FileSystem.CreateDirectory("modelos/familia")
         End If
-        If Not Directory.Exists("modelos\justiciafederal") Then
-            FileIO.FileSystem.CreateDirectory("modelos\justiciafederal")
+        If Not Directory.Exists("modelos/justiciafederal") Then
+            FileIO.FileSystem.CreateDirectory("modelos/justiciafederal")
         End If
-        If Not Directory.Exists("modelos\laboral") Then
-            FileIO.FileSystem.CreateDirectory("modelos\laboral")
-        End If
-
-        If Not Directory.Exists("modelos\penal") Then
-            FileIO.FileSystem.CreateDirectory("modelos\penal")
+        If Not Directory.Exists("modelos/laboral") Then
+            FileIO.FileSystem.CreateDirectory("modelos/laboral")
         End If
 
-        If Not Directory.Exists("modelos\seclo") Then
-            FileIO.FileSystem.CreateDirectory("modelos\seclo")
+        If Not Directory.Exists("modelos/penal") Then
+            FileIO.FileSystem.CreateDirectory("modelos/penal")
         End If
 
-        If Not Directory.Exists("modelos\seguridadsocial") Then
-            FileIO.FileSystem.CreateDirectory("modelos\seguridadsocial")
+        If Not Directory.Exists("modelos/seclo") Then
+            FileIO.FileSystem.CreateDirectory("modelos/seclo")
         End If
 
-        If Not Directory.Exists("modelos\varios") Then
-            FileIO.FileSystem.CreateDirectory("modelos\varios")
+        If Not Directory.Exists("modelos/seguridadsocial") Then
+            FileIO.FileSystem.CreateDirectory("modelos/seguridadsocial")
+        End If
+
+        If Not Directory.Exists("modelos/varios") Then
+            FileIO.FileSystem.CreateDirectory("modelos/varios")
         End If
     End Sub
     Public Function ConvenioparaBusqueda(ByVal xfDato As String, ByVal xfCategoria As String) As DataSet

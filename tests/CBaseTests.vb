@@ -1,0 +1,22 @@
+Imports System.IO
+Imports System.Data.SQLite
+Imports Xunit
+Imports ZallefenDatos
+
+Public Class CBaseTests
+
+    <Fact>
+    Public Sub GrabarEnBase_EscribeEnLaBaseCifrada()
+        Carpeta.Nueva()
+        Dim xBase As New CBase
+        Assert.True(xBase.GrabarEnBase("INSERT INTO contactos (id_contacto, apellidos) VALUES ('c-9', 'Paz')"))
+        Assert.Equal("Paz", Consulta("usuario", "SELECT apellidos FROM contactos WHERE id_contacto = 'c-9'").Rows(0)(0))
+        Assert.False(xBase.GrabarEnBase("INSERT INTO tabla_que_no_existe VALUES (1)"))
+        Using xConex As New SQLiteConnection("Data Source=bases/zallefen.db;Version=3;")
+            xConex.Open()
+            Dim xCmd As New SQLiteCommand("SELECT count(*) FROM contactos", xConex)
+            Assert.ThrowsAny(Of SQLiteException)(Function() xCmd.ExecuteScalar())
+        End Using
+    End Sub
+
+End Class

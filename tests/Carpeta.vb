@@ -1,0 +1,40 @@
+Imports System.IO
+Imports System.Data.SQLite
+Imports ZallefenDatos
+
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program's data paths are relative to the working folder, so each test starts in a fresh
+''' one holding bases/ and temp/, with zallefen.db made from the program's schema through CBase.
+''' </summary>
+Public Module Carpeta
+
+    Public Function Nueva() As String
+        Dim xDir As String = Path.Combine(Path.GetTempPath(), "zallefen-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Path.Combine(xDir, "bases"))
+        Directory.CreateDirectory(Path.Combine(xDir, "temp"))
+        Directory.SetCurrentDirectory(xDir)
+        Dim xBase As New CBase
+        xBase.GrabarEnBase(File.ReadAllText(Programa("bases/zallefen.sql")))
+        Return xDir
+    End Function
+
+    ''' <summary>A file of the build's output folder.</summary>
+    Public Function Programa(ByVal xfRuta As String) As String
+        Return Path.Combine(Path.GetDirectoryName(GetType(CBase).Assembly.Location), xfRuta)
+    End Function
+
+    ''' <summary>Runs a query on the database that CBase names xfTipo and returns its rows.</summary>
+    Public Function Consulta(ByVal xfTipo As String, ByVal xfSql As String) As DataTable
+        Dim xTabla As New DataTable
+        Using xConex As New SQLiteConnection(New CBase().CadenadeConeccion(xfTipo))
+            xConex.Open()
+            Using xDA As New SQLiteDataAdapter(xfSql, xConex)
+                xDA.Fill(xTabla)
+            End Using
+        End Using
+        Return xTabla
+    End Function
+
+End Module
