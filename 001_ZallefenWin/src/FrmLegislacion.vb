@@ -63,9 +63,9 @@ Public Class FrmLegislacion
 
     Private Sub MostrarResultado()
         If GridResult.SelectedRows.Count > 0 Then
-            ' Cells(1) is the second column in designer order (bound to "tipo"), so reordering the
-            ' grid columns changes the value sent to GenerarTemp.
-            CargarPDF(CStr(GridResult.SelectedRows(0).Cells(1).Value))
+            ' Cells(3) is the fourth column in designer order (the hidden one bound to "id"), the
+            ' document's key that GenerarTemp reads, so reordering the grid columns changes it.
+            CargarPDF(CStr(GridResult.SelectedRows(0).Cells(3).Value))
         End If
     End Sub
 
