@@ -19,4 +19,17 @@ Public Class CBaseTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SincroPrep_QuitaLaClaveYAnotaLaFecha()
+        Carpeta.Nueva()
+        Carpeta.Sincro(True)
+        Assert.ThrowsAny(Of SQLiteException)(Function() Consulta("sincro", "SELECT * FROM REV"))
+        Dim xBase As New CBase
+        xBase.SincroPrep("")
+        Dim xRev As DataTable = Consulta("sincro", "SELECT FECHA FROM REV")
+        Assert.Equal(1, xRev.Rows.Count)
+        Assert.Equal(CStr(Now.Date), xRev.Rows(0)(0))
+        Assert.True(xBase.GrabarEnSincro("DELETE FROM contactos WHERE id_contacto = 'c-1'"))
+    End Sub
+
 End Class

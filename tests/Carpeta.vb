@@ -25,6 +25,23 @@ Public Module Carpeta
         Return Path.Combine(Path.GetDirectoryName(GetType(CBase).Assembly.Location), xfRuta)
     End Function
 
+    ''' <summary>
+    ''' Makes temp/sincro.db from examples/sincro.sql, plain or encrypted with CBase's password (CBase
+    ''' writes it as zallefen.db, which is set aside meanwhile).
+    ''' </summary>
+    Public Sub Sincro(ByVal xfCifrada As Boolean)
+        Dim xSql As String = File.ReadAllText(Programa("sincro.sql"))
+        Dim xBase As New CBase
+        If Not xfCifrada Then
+            xBase.GrabarEnSincro(xSql)
+            Return
+        End If
+        File.Move("bases/zallefen.db", "bases/zallefen.db.aparte")
+        xBase.GrabarEnBase(xSql)
+        File.Move("bases/zallefen.db", "temp/sincro.db")
+        File.Move("bases/zallefen.db.aparte", "bases/zallefen.db")
+    End Sub
+
     ''' <summary>Runs a query on the database that CBase names xfTipo and returns its rows.</summary>
     Public Function Consulta(ByVal xfTipo As String, ByVal xfSql As String) As DataTable
         Dim xTabla As New DataTable
