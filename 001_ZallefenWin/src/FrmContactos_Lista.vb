@@ -86,7 +86,7 @@ Public Class FrmContactos_Lista
     Private Sub LinkEmail_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkEmail.LinkClicked
         ' The "..." placeholder has no "@", so clicking it shows the warning.
         If Me.LinkEmail.Text.Contains("@") Then
-            Process.Start("mailto:" & Me.LinkEmail.Text & "?subject=Enviado desde Zallefen&body=Mensaje procesado automaticamente con Zallefen®")
+            Navegador.Abrir("mailto:" & Me.LinkEmail.Text & "?subject=Enviado desde Zallefen&body=Mensaje procesado automaticamente con Zallefen®")
         Else
             MsgBox("La direccion de e-mail no es valida!", MsgBoxStyle.Exclamation)
         End If

@@ -55,7 +55,7 @@ Partial Public Class FrmEscritos_Nuevo
         CargarConfInicial()
 
         If xMod = True Then
-            Richeditcontrol1.LoadDocument(Application.StartupPath & "\" & "fichas\" & xIDFicha & "\" & xArchivo & ".fjs", DocumentFormat.Doc)
+            Richeditcontrol1.LoadDocument(Application.StartupPath & "/" & "fichas/" & xIDFicha & "/" & xArchivo & ".fjs", DocumentFormat.Doc)
         Else
             xPagTotal = 1
             'CARGO EL TEXTO

@@ -7,7 +7,7 @@ Public Class FrmExpedientesWeb
             ' Tag holds the portal address that CargarItems stored for this entry.
             xURL = CStr(ListExpedientesWeb.SelectedItems.Item(0).Tag)
             ' Starting a URL hands it to the shell, which opens it in the default browser.
-            Process.Start(xURL)
+            Navegador.Abrir(xURL)
         End If
     End Sub
 

@@ -12,7 +12,7 @@ Public Class FrmLinksdeInteres
         If ListExpedientesWeb.SelectedItems.Count > 0 Then
             xURL = ListExpedientesWeb.SelectedItems(0).Tag
             ' Passing a URL to Process.Start opens it in the default browser.
-            Process.Start(xURL)
+            Navegador.Abrir(xURL)
         End If
     End Sub
     ''' <summary>

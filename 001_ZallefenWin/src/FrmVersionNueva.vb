@@ -18,14 +18,14 @@ Public Class FrmVersionNueva
     Private Sub FrmPopup_View_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Must match the path ImportarDatos downloads to; this only points at the file, so
         ' ImportarDatos has to run first.
-        PictureBox1.ImageLocation = Application.StartupPath & "\temp\folleto.jpg"
+        PictureBox1.ImageLocation = Application.StartupPath & "/temp/folleto.jpg"
         PictureBox1.Refresh()
     End Sub
 
     '''si el Usuario quiere visitar la pagina del popup hace el click
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         ' xLink is assigned only in ImportarDatos.
-        System.Diagnostics.Process.Start(xLink)
+        Navegador.Abrir(xLink)
         FrmPopUp.Close()
         Me.Close()
     End Sub
@@ -38,7 +38,7 @@ Public Class FrmVersionNueva
             xLink = "http://www.vendor.example"
             ' WebClient.DownloadFile does not create missing folders, so the temp folder must
             ' exist first.
-            If Not Directory.Exists(Application.StartupPath & "\temp") Then MkDir(Application.StartupPath & "\temp\")
+            If Not Directory.Exists(Application.StartupPath & "/temp") Then MkDir(Application.StartupPath & "/temp/")
             Dim myPing As New Ping
             Dim mySend As PingReply = myPing.Send("www.vendor.example", 30)
 
@@ -49,7 +49,7 @@ Public Class FrmVersionNueva
             End If
             Dim myWebClient As WebClient
             myWebClient = New WebClient()
-            myWebClient.DownloadFile(New Uri("http://www.vendor.example/mobile/novedades/folleto.jpg"), Application.StartupPath & "\temp\folleto.jpg")
+            myWebClient.DownloadFile(New Uri("http://www.vendor.example/mobile/novedades/folleto.jpg"), Application.StartupPath & "/temp/folleto.jpg")
             myWebClient.Dispose()
 
         Catch ex As System.Exception

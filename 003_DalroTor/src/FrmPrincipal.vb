@@ -40,11 +40,11 @@ Public Class FrmPrincipal
     End Sub
     Private Sub LinkWeb_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkWeb.LinkClicked
         'Direccionar navegador a nuestra web
-        Process.Start("http://www.vendor.example")
+        Navegador.Abrir("http://www.vendor.example")
     End Sub
     Private Sub LinkMail_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkMail.LinkClicked
         'Direccionar a cliente de correo
-        Process.Start("mailto:info@vendor.example?subject=Mail desde Actualizador Zallefen")
+        Navegador.Abrir("mailto:info@vendor.example?subject=Mail desde Actualizador Zallefen")
     End Sub
 
 #End Region
@@ -119,7 +119,7 @@ Public Class FrmPrincipal
                 Progreso("20")
                 Application.DoEvents()
                 If IO.Directory.Exists("updates") = False Then
-                    MkDir(Application.StartupPath + "\updates\")
+                    MkDir(Application.StartupPath + "/updates/")
                 End If
                 ListLog.Items(ListLog.Items.Count - 1).ImageIndex = 2
                 Application.DoEvents()
@@ -143,7 +143,7 @@ Public Class FrmPrincipal
                     Application.DoEvents()
                     '******************************
                     'Llamamos a Funcion de Extraccion
-                    Extraer(Application.StartupPath + "\updates\fojaswin.zip", Application.StartupPath + "\")
+                    Extraer(Application.StartupPath + "/updates/fojaswin.zip", Application.StartupPath + "/")
                     '******************************
                     'Indicamos Progreso
                     ListLog.Items(ListLog.Items.Count - 1).ImageIndex = 2
@@ -170,7 +170,7 @@ Public Class FrmPrincipal
                     Application.DoEvents()
                     '******************************
                     'Llamamos a Funcion de Extraccion
-                    Extraer(Application.StartupPath + "\updates\info.zip", Application.StartupPath + "\bases\")
+                    Extraer(Application.StartupPath + "/updates/info.zip", Application.StartupPath + "/bases/")
                     '******************************
                     'Indicamos Progreso
                     ListLog.Items(ListLog.Items.Count - 1).ImageIndex = 2

@@ -1,0 +1,6 @@
+' PLACEHOLDER (coordinator): replaced by the real form.
+Public Class FrmLegislacionView
+    Inherits Form
+    Public Sub Cargar()
+    End Sub
+End Class
