@@ -1,0 +1,39 @@
+Imports System.IO
+Imports System.Net.Sockets
+
+''' <summary>
+''' Starts and stops the stand-in server (stubs/Servidor) that the sign-in, the version check and
+''' the updater reach on 127.0.0.1:80.
+''' </summary>
+Public Module Servidor
+    Private xProceso As Process
+
+    Public Function Responde() As Boolean
+        Try
+            Using xCliente As New TcpClient("127.0.0.1", 80)
+                Return True
+            End Using
+        Catch ex As SocketException
+            Return False
+        End Try
+    End Function
+
+    Public Sub Iniciar()
+        If Responde() Then Return
+        Dim xExe As String = Path.GetFullPath(Path.Combine(Application.StartupPath, "../../stubs/Servidor/bin/Servidor.exe"))
+        xProceso = Process.Start(New ProcessStartInfo("mono", """" & xExe & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim xLimite As Date = Now.AddSeconds(60)
+        Do Until Responde()
+            If Now > xLimite Then Throw New TimeoutException("Servidor")
+            Threading.Thread.Sleep(200)
+        Loop
+    End Sub
+
+    ''' <summary>Stops the server that Iniciar started.</summary>
+    Public Sub Detener()
+        If xProceso Is Nothing Then Throw New InvalidOperationException("The server was not started by the tests.")
+        xProceso.Kill()
+        xProceso.WaitForExit()
+        xProceso = Nothing
+    End Sub
+End Module
