@@ -51,7 +51,7 @@ Public Class DatosTests
         Dim xSincro As CSincro = NuevaSincro()
         Assert.Equal({"Ana Paz", "Luis Sosa"}, Columna(xSincro.FichasInt("f-1"), "contacto"))
         Dim xInt As CFichas.xFichaInt = xSincro.FichasIntDatos("i-3")
-        Assert.Equal({"f-2", "ACTOR", "Eva Roca", "-"}, {xInt.ficha_cab, xInt.tipo, xInt.nombre, xInt.observaciones})
+        Assert.Equal({"i-3", "f-2", "ACTOR", "Eva Roca", "-"}, {xInt.Id_fichaint, xInt.ficha_cab, xInt.tipo, xInt.nombre, xInt.observaciones})
         Assert.True(xSincro.EliminarFichaInts("f-1"))
         Assert.Equal({"i-3"}, Sincro("fichas_int", "id_fichaint"))
     End Sub

@@ -438,7 +438,7 @@ Public Class CSincro
             If (xDs.Tables.Count > 0) Then
                 If (xDs.Tables.Item(0).Rows.Count > 0) Then
                     xxFichaInt.ficha_cab = xDs.Tables.Item(0).Rows(0).Item("id_fichacab")
-                    xxFichaInt.tipo = xDs.Tables.Item(0).Rows(0).Item("id_fichaint")
+                    xxFichaInt.Id_fichaint = xDs.Tables.Item(0).Rows(0).Item("id_fichaint")
                     xxFichaInt.observaciones = xDs.Tables.Item(0).Rows(0).Item("observaciones")
                     xxFichaInt.nombre = xDs.Tables.Item(0).Rows(0).Item("contacto")
                     xxFichaInt.tipo = xDs.Tables.Item(0).Rows(0).Item("clasificacion")
