@@ -63,6 +63,10 @@ Public Class FrmPrincipal
             'Creamos Array con los procesos actualmente en ejecucion
             Dim NombreProceso As String = "Zallefen"
             Dim Procesos As Array = Process.GetProcessesByName(NombreProceso)
+            'Bajo Mono Zallefen corre como "mono Zallefen.exe" y su nombre de proceso es el de mono
+            If Procesos.Length = 0 AndAlso IO.Directory.Exists("/proc") Then
+                Procesos = Process.GetProcesses().Where(Function(xP) EsZallefen(xP.Id)).ToArray()
+            End If
             'Recorremos array de procesos asignando a la variable y matamos si esta en la lista
             For Each Proceso In Procesos
                 Proceso.Kill()
@@ -70,6 +74,15 @@ Public Class FrmPrincipal
             CerrarZallefen = True
         Catch ex As Exception
             CerrarZallefen = False
+        End Try
+    End Function
+    Private Function EsZallefen(ByVal xfId As Integer) As Boolean
+        'Linea de comandos del proceso sin las opciones: mono, el programa y sus argumentos
+        Try
+            Dim xArgs() As String = IO.File.ReadAllText("/proc/" & xfId & "/cmdline").Split(ChrW(0)).Where(Function(xA) Not xA.StartsWith("-")).ToArray()
+            Return xArgs.Length > 1 AndAlso GetFileName(xArgs(0)).StartsWith("mono") AndAlso GetFileName(xArgs(1)) = "Zallefen.exe"
+        Catch ex As Exception
+            Return False
         End Try
     End Function
     Private Sub ActualizarSistema()

@@ -1,0 +1,61 @@
+Imports System.IO
+Imports System.Net
+Imports Xunit
+Imports ZallefenDatos
+
+''' <summary>
+''' DalroTor's update from its FrmPrincipal against the stand-in site. DalroTor downloads into the
+''' current directory and extracts into Application.StartupPath (tests/bin), so that is the working
+''' folder here. The form is never closed: its FormClosing ends the process.
+''' </summary>
+Public Class DalroTorTests
+
+    Private Sub Limpiar()
+        File.Delete("bases/info.db")
+        File.Delete("bases/modcct.db")
+        If Directory.Exists("updates") Then Directory.Delete("updates", True)
+    End Sub
+
+    ''' <summary>Presses Actualizar and answers FrmAdvertencia with the button xfBoton chooses.</summary>
+    Private Function Actualizar(ByVal xfBoton As Func(Of DalroTor.FrmAdvertencia, Button)) As DalroTor.FrmPrincipal
+        Dim xForm = Ui.Hacer(Function()
+                                 DalroTor.My.MyProject.Forms.FrmPrincipal.Show()
+                                 Return DalroTor.My.MyProject.Forms.FrmPrincipal
+                             End Function)
+        Ui.Lanzar(Sub() xForm.BtnActualizar.PerformClick())
+        Dim xAviso = Ui.Ventana(Of DalroTor.FrmAdvertencia)()
+        Ui.Hacer(Sub() xfBoton(xAviso).PerformClick())
+        Ui.Terminar()
+        Return xForm
+    End Function
+
+    <Fact>
+    Public Sub Actualizar_RechazadaAceptadaYSinServidor()
+        Servidor.Iniciar()
+        Directory.SetCurrentDirectory(Application.StartupPath)
+        Limpiar()
+        Try
+            Actualizar(Function(a) a.BtnRechazar)
+            Assert.False(Directory.Exists("updates"))
+
+            Ui.Mensajes.Clear()
+            Dim xForm = Actualizar(Function(a) a.BtnAceptar)
+            Assert.Equal({"El Proceso de Actualizacion ha finalizado."}, Ui.Mensajes)
+            Assert.Equal(100, Ui.Hacer(Function() xForm.ProgressBar.Value))
+            Assert.Equal(Enumerable.Repeat(2, 8), Ui.Hacer(Function() xForm.ListLog.Items.Cast(Of ListViewItem).Select(Function(i) i.ImageIndex).ToList))
+            Assert.Equal("LEY_20744", Ui.Hacer(Function() New CLegislacion().LegislacionparaBusqueda("LEY", "20744")).Tables(0).Rows(0)("id"))
+            Assert.Equal(2, Ui.Hacer(Function() New CModelos().ConvenioparaBusqueda("Demanda", "TODAS LAS CATEGORIAS")).Tables(0).Rows.Count)
+
+            Servidor.Detener()
+            Dim xEsperado As String = Assert.Throws(Of WebException)(Sub() Call New WebClient().DownloadData("http://www.vendor.example/updates/info.zip")).Message
+            Ui.Mensajes.Clear()
+            Actualizar(Function(a) a.BtnAceptar)
+            Assert.Equal({xEsperado}, Ui.Mensajes)
+            Assert.Equal(0, Ui.Hacer(Function() xForm.ProgressBar.Value))
+        Finally
+            Servidor.Iniciar()
+            Limpiar()
+        End Try
+    End Sub
+
+End Class
