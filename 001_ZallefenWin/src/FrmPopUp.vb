@@ -1,5 +1,7 @@
-' PLACEHOLDER (coordinator): replaced by the real form.
+''' <summary>
+''' The dim backdrop that FrmPrincipal lays over itself behind the new-version notice
+''' (FrmVersionNueva closes it).
+''' </summary>
 Public Class FrmPopUp
-    Inherits Form
-    
+
 End Class
