@@ -24,22 +24,12 @@ Public Class InicioTests
         Return xRes
     End Function
 
-    ''' <summary>FrmSplash's sound plays loading.wav from the program folder; under Mono a missing
-    ''' file ends the program from the sound's thread, so the folder gets a silent one.</summary>
-    Private Sub Sonido()
-        Dim xWav As New BinaryWriter(File.Create("loading.wav"))
-        xWav.Write("RIFF".ToCharArray) : xWav.Write(36) : xWav.Write("WAVEfmt ".ToCharArray) : xWav.Write(16)
-        xWav.Write(CShort(1)) : xWav.Write(CShort(1)) : xWav.Write(8000) : xWav.Write(8000) : xWav.Write(CShort(1)) : xWav.Write(CShort(8))
-        xWav.Write("data".ToCharArray) : xWav.Write(0)
-        xWav.Close()
-    End Sub
-
     <Fact>
     Public Sub Inicio_IngresoSplashPrincipalYAviso()
         Servidor.Iniciar()
         Carpeta.Nueva()
         File.Copy(Programa("config.xml"), "config.xml")
-        Sonido()
+        File.Copy(Programa("loading.wav"), "loading.wav")
         Ui.Mensajes.Clear()
         Assert.Equal(DialogResult.Cancel, Ingresar("abogado", "otra"))
         Assert.Equal({"Usuario o Contraseña Incorrecto." & vbCrLf & "Verifiquelos y vuelva a intentar."}, Ui.Mensajes)
