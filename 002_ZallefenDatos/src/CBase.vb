@@ -108,4 +108,54 @@ Public Class CBase
 
     End Function
 
+    Private Shared xRnd As New Random
+
+    ''' <summary>
+    ''' xfPrefijo followed by len random characters, as CCalendario's randomString does: the codes
+    ''' of CContactos and CFichas.
+    ''' </summary>
+    Friend Function randomString(ByVal xfPrefijo As String, ByVal len As Integer) As String
+        Dim AB As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+        randomString = ""
+        For i As Integer = 0 To len - 1
+            randomString += Mid$(AB, xRnd.Next(AB.Length) + 1, 1)
+        Next
+        Return xfPrefijo & randomString
+    End Function
+
+    ''' <summary>
+    ''' Runs one statement on zallefen.db with xfParam as name/value pairs ("@id", valor, ...);
+    ''' Nothing is bound as "". Exceptions reach the caller.
+    ''' </summary>
+    Friend Function Ejecutar(ByVal xfSql As String, ByVal ParamArray xfParam() As String) As Boolean
+        Using xConex As New SQLiteConnection(CadenadeConeccion("usuario"))
+            xConex.Open()
+            Using xCmd As New SQLiteCommand(xfSql, xConex)
+                For i As Integer = 0 To xfParam.Length - 2 Step 2
+                    xCmd.Parameters.AddWithValue(xfParam(i), If(xfParam(i + 1), ""))
+                Next
+                xCmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Fills a DataSet whose table is xfTabla from zallefen.db, with xfParam bound as in Ejecutar.
+    ''' Exceptions reach the caller.
+    ''' </summary>
+    Friend Function Leer(ByVal xfTabla As String, ByVal xfSql As String, ByVal ParamArray xfParam() As String) As DataSet
+        Dim xDs As New DataSet(xfTabla)
+        Using xConex As New SQLiteConnection(CadenadeConeccion("usuario"))
+            xConex.Open()
+            Using xDA As New SQLiteDataAdapter(xfSql, xConex)
+                For i As Integer = 0 To xfParam.Length - 2 Step 2
+                    xDA.SelectCommand.Parameters.AddWithValue(xfParam(i), If(xfParam(i + 1), ""))
+                Next
+                xDA.Fill(xDs, xfTabla)
+            End Using
+        End Using
+        Return xDs
+    End Function
+
 End Class

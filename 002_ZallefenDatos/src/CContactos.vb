@@ -6,7 +6,7 @@ Imports System.Data.SQLite
 ''' </summary>
 Public Class CContactos
 
-    Private Shared xRnd As New Random
+    Private xBase As New CBase
 
     ''' <summary>
     ''' Every field is text, one per column of contactos.
@@ -29,54 +29,6 @@ Public Class CContactos
     End Structure
 
     ''' <summary>
-    ''' Returns "cwu-" followed by len random characters, as CCalendario does for events.
-    ''' </summary>
-    Private Function randomString(ByVal len As Integer) As String
-        Dim AB As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ"
-        randomString = ""
-        For i As Integer = 0 To len - 1
-            randomString += Mid$(AB, xRnd.Next(AB.Length) + 1, 1)
-        Next
-        Return "cwu-" & randomString
-    End Function
-
-    ''' <summary>
-    ''' Runs one statement on zallefen.db with xfParam as name/value pairs ("@id", valor, ...);
-    ''' Nothing is bound as "". Exceptions reach the caller.
-    ''' </summary>
-    Private Function Ejecutar(ByVal xfSql As String, ByVal ParamArray xfParam() As String) As Boolean
-        Dim xBase As New CBase
-        Using xConex As New SQLiteConnection(xBase.CadenadeConeccion("usuario"))
-            xConex.Open()
-            Using xCmd As New SQLiteCommand(xfSql, xConex)
-                For i As Integer = 0 To xfParam.Length - 2 Step 2
-                    xCmd.Parameters.AddWithValue(xfParam(i), If(xfParam(i + 1), ""))
-                Next
-                xCmd.ExecuteNonQuery()
-            End Using
-        End Using
-        Return True
-    End Function
-
-    ''' <summary>
-    ''' Fills a DataSet from zallefen.db, with xfParam bound as in Ejecutar. Exceptions reach the caller.
-    ''' </summary>
-    Private Function Leer(ByVal xfSql As String, ByVal ParamArray xfParam() As String) As DataSet
-        Dim xDs As New DataSet("Contactos")
-        Dim xBase As New CBase
-        Using xConex As New SQLiteConnection(xBase.CadenadeConeccion("usuario"))
-            xConex.Open()
-            Using xDA As New SQLiteDataAdapter(xfSql, xConex)
-                For i As Integer = 0 To xfParam.Length - 2 Step 2
-                    xDA.SelectCommand.Parameters.AddWithValue(xfParam(i), If(xfParam(i + 1), ""))
-                Next
-                xDA.Fill(xDs, "Contactos")
-            End Using
-        End Using
-        Return xDs
-    End Function
-
-    ''' <summary>
     ''' Active contacts with the 13 columns FrmContactos_Lista binds. xfCampo is CmbFiltro's text
     ''' (Apellidos, Nombres, Documento, Dirección, Ciudad) or a column name. xfIntrinseco matches
     ''' xfDato anywhere, else at the start; xfRango takes a dato such as "a-b" and matches values
@@ -97,13 +49,13 @@ Public Class CContactos
             Dim xSql As String = "Select id_contacto, nombres, apellidos, telefono1, telefono2, email, direccion, ciudad, " _
                 & "cod_postal, provincia, tipo_doc, nro_doc, estado From contactos WHERE estado = 'ACTIVO'"
             If xfDato = "" Then
-                xDs = Leer(xSql & " ORDER BY apellidos, nombres")
+                xDs = xBase.Leer("Contactos", xSql & " ORDER BY apellidos, nombres")
             ElseIf xfRango Then
                 xSql = xSql & " AND lower(substr(" & xCampo & ", 1, 1)) BETWEEN @desde AND @hasta ORDER BY apellidos, nombres"
-                xDs = Leer(xSql, "@desde", LCase(Left(xfDato, 1)), "@hasta", LCase(Right(xfDato, 1)))
+                xDs = xBase.Leer("Contactos", xSql, "@desde", LCase(Left(xfDato, 1)), "@hasta", LCase(Right(xfDato, 1)))
             Else
                 xSql = xSql & " AND " & xCampo & " LIKE @dato ORDER BY apellidos, nombres"
-                xDs = Leer(xSql, "@dato", If(xfIntrinseco, "%", "") & xfDato & "%")
+                xDs = xBase.Leer("Contactos", xSql, "@dato", If(xfIntrinseco, "%", "") & xfDato & "%")
             End If
             Return xDs
         Catch ex As Exception
@@ -119,7 +71,7 @@ Public Class CContactos
     ''' </summary>
     Public Function EliminarContacto(ByVal xfID As String) As Boolean
         Try
-            Return Ejecutar("UPDATE contactos SET estado = 'ELIMINADO' WHERE id_contacto = @id", "@id", xfID)
+            Return xBase.Ejecutar("UPDATE contactos SET estado = 'ELIMINADO' WHERE id_contacto = @id", "@id", xfID)
         Catch ex As Exception
             MsgBox(ex.Message)
             Return False
@@ -146,12 +98,12 @@ Public Class CContactos
                 If xfCodigo = "NC" Then
                     ' Draws codes until none of the contacts has it.
                     Do
-                        xfCodigo = randomString(10)
-                    Loop While Leer("Select id_contacto From contactos WHERE id_contacto = @id", "@id", xfCodigo).Tables(0).Rows.Count > 0
+                        xfCodigo = xBase.randomString("cwu-", 10)
+                    Loop While xBase.Leer("Contactos", "Select id_contacto From contactos WHERE id_contacto = @id", "@id", xfCodigo).Tables(0).Rows.Count > 0
                 End If
             End If
             With xfContacto
-                Return Ejecutar(xSql, "@id", xfCodigo, "@nombres", .Nombres, "@apellidos", .Apellidos, "@tipo_doc", .TipoDoc,
+                Return xBase.Ejecutar(xSql, "@id", xfCodigo, "@nombres", .Nombres, "@apellidos", .Apellidos, "@tipo_doc", .TipoDoc,
                     "@nro_doc", .NroDoc, "@telefono1", .Telefono1, "@telefono2", .Telefono2, "@email", .Email, "@direccion", .Direccion,
                     "@ciudad", .Ciudad, "@cod_postal", .CodPostal, "@provincia", .Provincia, "@estado", .Estado, "@clasificacion", .Clasificacion)
             End With
@@ -167,7 +119,7 @@ Public Class CContactos
     Public Function DatosdeContacto(ByVal xfID As String) As xContacto
         Dim xRetorno As New xContacto
         Try
-            Dim xDs As DataSet = Leer("Select * From contactos WHERE id_contacto = @id", "@id", xfID)
+            Dim xDs As DataSet = xBase.Leer("Contactos", "Select * From contactos WHERE id_contacto = @id", "@id", xfID)
             If xDs.Tables(0).Rows.Count > 0 Then
                 ' ToString turns a NULL column into "".
                 With xDs.Tables(0).Rows(0)

@@ -8,7 +8,7 @@ Imports System.Data.SQLite
 ''' </summary>
 Public Class CFichas
 
-    Private Shared xRnd As New Random
+    Private xBase As New CBase
 
     ''' <summary>
     ''' The header of a case file (fichas_cab).
@@ -61,59 +61,10 @@ Public Class CFichas
     End Structure
 
     ''' <summary>
-    ''' xfPrefijo followed by len random characters, as CCalendario's randomString does.
-    ''' </summary>
-    Private Function randomString(ByVal xfPrefijo As String, ByVal len As Integer) As String
-        Dim AB As String = "0123456789ABCDEFGHIJKLMNOPQRSTUVWXYZ"
-        randomString = ""
-        For i As Integer = 0 To len - 1
-            randomString += Mid$(AB, xRnd.Next(AB.Length) + 1, 1)
-        Next
-        Return xfPrefijo & randomString
-    End Function
-
-    ''' <summary>
     ''' Today as year-month-day, the format CSQLite.CampoFechaMod writes.
     ''' </summary>
     Private Function Hoy() As String
         Return Now.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
-    End Function
-
-    ''' <summary>
-    ''' Runs one statement on zallefen.db with xfParam as name/value pairs ("@id", valor, ...);
-    ''' Nothing is bound as "". Exceptions reach the caller.
-    ''' </summary>
-    Private Function Ejecutar(ByVal xfSql As String, ByVal ParamArray xfParam() As String) As Boolean
-        Dim xBase As New CBase
-        Using xConex As New SQLiteConnection(xBase.CadenadeConeccion("usuario"))
-            xConex.Open()
-            Using xCmd As New SQLiteCommand(xfSql, xConex)
-                For i As Integer = 0 To xfParam.Length - 2 Step 2
-                    xCmd.Parameters.AddWithValue(xfParam(i), If(xfParam(i + 1), ""))
-                Next
-                xCmd.ExecuteNonQuery()
-            End Using
-        End Using
-        Return True
-    End Function
-
-    ''' <summary>
-    ''' Fills a DataSet whose table is xfTabla, with xfParam bound as in Ejecutar. Exceptions reach
-    ''' the caller.
-    ''' </summary>
-    Private Function Leer(ByVal xfTabla As String, ByVal xfSql As String, ByVal ParamArray xfParam() As String) As DataSet
-        Dim xDs As New DataSet(xfTabla)
-        Dim xBase As New CBase
-        Using xConex As New SQLiteConnection(xBase.CadenadeConeccion("usuario"))
-            xConex.Open()
-            Using xDA As New SQLiteDataAdapter(xfSql, xConex)
-                For i As Integer = 0 To xfParam.Length - 2 Step 2
-                    xDA.SelectCommand.Parameters.AddWithValue(xfParam(i), If(xfParam(i + 1), ""))
-                Next
-                xDA.Fill(xDs, xfTabla)
-            End Using
-        End Using
-        Return xDs
     End Function
 
     ''' <summary>
@@ -130,8 +81,8 @@ Public Class CFichas
             xSql = "INSERT INTO " & xfTabla & " (" & xfCampoId & ", " & String.Join(", ", xfCampos) & ") VALUES (@" & xfCampoId & ", @" & String.Join(", @", xfCampos) & ")"
             If xfCodigo = "NC" Then
                 Do
-                    xfCodigo = randomString(xfPrefijo, 10)
-                Loop While Leer(xfTabla, "Select _id From " & xfTabla & " WHERE " & xfCampoId & " = @id", "@id", xfCodigo).Tables(0).Rows.Count > 0
+                    xfCodigo = xBase.randomString(xfPrefijo, 10)
+                Loop While xBase.Leer(xfTabla, "Select _id From " & xfTabla & " WHERE " & xfCampoId & " = @id", "@id", xfCodigo).Tables(0).Rows.Count > 0
             End If
         End If
         Dim xParam As New List(Of String) From {"@" & xfCampoId, xfCodigo}
@@ -139,7 +90,7 @@ Public Class CFichas
             xParam.Add("@" & xfCampos(i))
             xParam.Add(xfValores(i))
         Next
-        Return Ejecutar(xSql, xParam.ToArray)
+        Return xBase.Ejecutar(xSql, xParam.ToArray)
     End Function
 
     ''' <summary>
@@ -173,7 +124,7 @@ Public Class CFichas
     Public Function DatosdeFicha(ByVal xfID As String) As xFichaCab
         Dim xRetorno As New xFichaCab
         Try
-            Dim xDs As DataSet = Leer("Fichas_Cab", "Select id_fichacab, anio, juzgado, materia, expediente, pri_instancia, seg_instancia, ter_instancia, " _
+            Dim xDs As DataSet = xBase.Leer("Fichas_Cab", "Select id_fichacab, anio, juzgado, materia, expediente, pri_instancia, seg_instancia, ter_instancia, " _
                 & "CAST(fecha_inicio AS TEXT) AS fecha_inicio, caratula, caratula_actor, caratula_demandado, caratula_proceso, fuero, estado, " _
                 & "avance, alerta, alerta_m, CAST(fecha_mod AS TEXT) AS fecha_mod From fichas_cab WHERE id_fichacab = @id", "@id", xfID)
             If xDs.Tables(0).Rows.Count > 0 Then
@@ -214,7 +165,7 @@ Public Class CFichas
     Public Function FichasparaBusqueda(Optional ByVal xfDato As String = "") As DataSet
         Dim xDs As New DataSet("Fichas_Cab")
         Try
-            xDs = Leer("Fichas_Cab", "Select id_fichacab, caratula, expediente, juzgado, fuero, avance, CAST(fecha_mod AS TEXT) AS fecha_mod From fichas_cab " _
+            xDs = xBase.Leer("Fichas_Cab", "Select id_fichacab, caratula, expediente, juzgado, fuero, avance, CAST(fecha_mod AS TEXT) AS fecha_mod From fichas_cab " _
                        & "WHERE estado <> 'ELIMINADO' AND caratula LIKE @dato ORDER BY caratula", "@dato", "%" & xfDato & "%")
             Return xDs
         Catch ex As Exception
@@ -231,7 +182,7 @@ Public Class CFichas
     Public Function RenglonesFicha(ByVal xfID As String) As DataSet
         Dim xDs As New DataSet("Fichas_Det")
         Try
-            xDs = Leer("Fichas_Det", "Select id_fichadet, tipo, descripcion, estado, CAST(fecha AS TEXT) AS fecha, url From fichas_det " _
+            xDs = xBase.Leer("Fichas_Det", "Select id_fichadet, tipo, descripcion, estado, CAST(fecha AS TEXT) AS fecha, url From fichas_det " _
                        & "WHERE ficha_cab = @id AND estado <> 'ELIMINADO' ORDER BY fecha, _id", "@id", xfID)
             Return xDs
         Catch ex As Exception
@@ -248,7 +199,7 @@ Public Class CFichas
     Public Function PersonasFicha(ByVal xfID As String) As DataSet
         Dim xDs As New DataSet("Fichas_Int")
         Try
-            xDs = Leer("Fichas_Int", "Select id_fichaint, clasificacion, contacto, observaciones, estado From fichas_int " _
+            xDs = xBase.Leer("Fichas_Int", "Select id_fichaint, clasificacion, contacto, observaciones, estado From fichas_int " _
                        & "WHERE id_fichacab = @id ORDER BY _id", "@id", xfID)
             Return xDs
         Catch ex As Exception
@@ -270,7 +221,7 @@ Public Class CFichas
                 If Guardar(xfModifica, "fichas_det", "id_fichadet", "dwu-", xfCodigo, {"ficha_cab", "tipo", "descripcion", "estado", "fecha", "url"},
                            {.ficha_cab, .tipo, .descripcion, .estado, .fecha, .url}) Then
                     .Id_fichadet = xfCodigo
-                    Return Ejecutar("UPDATE fichas_cab SET fecha_mod = @fecha WHERE id_fichacab = @id", "@fecha", Hoy(), "@id", .ficha_cab)
+                    Return xBase.Ejecutar("UPDATE fichas_cab SET fecha_mod = @fecha WHERE id_fichacab = @id", "@fecha", Hoy(), "@id", .ficha_cab)
                 End If
             End With
             Return False
@@ -302,12 +253,12 @@ Public Class CFichas
     ''' </summary>
     Public Function LlenarIdsFichasDet() As Boolean
         Try
-            For Each xFila As DataRow In Leer("Fichas_Det", "Select _id From fichas_det WHERE id_fichadet IS NULL OR id_fichadet = ''").Tables(0).Rows
+            For Each xFila As DataRow In xBase.Leer("Fichas_Det", "Select _id From fichas_det WHERE id_fichadet IS NULL OR id_fichadet = ''").Tables(0).Rows
                 Dim xCodigo As String
                 Do
-                    xCodigo = randomString("dwu-", 10)
-                Loop While Leer("Fichas_Det", "Select _id From fichas_det WHERE id_fichadet = @id", "@id", xCodigo).Tables(0).Rows.Count > 0
-                Ejecutar("UPDATE fichas_det SET id_fichadet = @codigo WHERE _id = @id", "@codigo", xCodigo, "@id", xFila("_id").ToString)
+                    xCodigo = xBase.randomString("dwu-", 10)
+                Loop While xBase.Leer("Fichas_Det", "Select _id From fichas_det WHERE id_fichadet = @id", "@id", xCodigo).Tables(0).Rows.Count > 0
+                xBase.Ejecutar("UPDATE fichas_det SET id_fichadet = @codigo WHERE _id = @id", "@codigo", xCodigo, "@id", xFila("_id").ToString)
             Next
             Return True
         Catch ex As Exception
@@ -322,7 +273,7 @@ Public Class CFichas
     Public Function ActualizarFichasSinMov() As Boolean
         Try
             ' Reading: case files in progress unchanged (fecha_mod) for six months become SIN MOVIMIENTO; changed ones go back to EN TRAMITE.
-            Return Ejecutar("UPDATE fichas_cab SET avance = CASE WHEN fecha_mod < @fecha THEN 'SIN MOVIMIENTO' ELSE 'EN TRAMITE' END " _
+            Return xBase.Ejecutar("UPDATE fichas_cab SET avance = CASE WHEN fecha_mod < @fecha THEN 'SIN MOVIMIENTO' ELSE 'EN TRAMITE' END " _
                             & "WHERE avance IN ('EN TRAMITE', 'SIN MOVIMIENTO')", "@fecha", Now.AddMonths(-6).ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture))
         Catch ex As Exception
             Return False
@@ -338,7 +289,7 @@ Public Class CFichas
                 FileIO.FileSystem.CreateDirectory("fichas")
             End If
             ' Reading: folders named by a case file's row (_id) move to fichas/<id_fichacab>, where filings are saved and read.
-            For Each xFila As DataRow In Leer("Fichas_Cab", "Select _id, id_fichacab From fichas_cab WHERE id_fichacab <> ''").Tables(0).Rows
+            For Each xFila As DataRow In xBase.Leer("Fichas_Cab", "Select _id, id_fichacab From fichas_cab WHERE id_fichacab <> ''").Tables(0).Rows
                 Dim xViejo As String = "fichas/" & xFila("_id").ToString
                 Dim xNuevo As String = "fichas/" & xFila("id_fichacab").ToString
                 If Directory.Exists(xViejo) AndAlso Not Directory.Exists(xNuevo) Then
