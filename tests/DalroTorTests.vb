@@ -6,7 +6,7 @@ Imports ZallefenDatos
 ''' <summary>
 ''' DalroTor's update from its FrmPrincipal against the stand-in site. DalroTor downloads into the
 ''' current directory and extracts into Application.StartupPath (tests/bin), so that is the working
-''' folder here. The form is never closed: its FormClosing ends the process.
+''' folder here. No form is allowed to close: its FormClosing ends the process (the tests answer No).
 ''' </summary>
 Public Class DalroTorTests
 
@@ -56,6 +56,29 @@ Public Class DalroTorTests
             Servidor.Iniciar()
             Limpiar()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Enlaces_LleganAXdgOpenYSalirPregunta()
+        Dim xLog As String = Path.Combine(Carpeta.Nueva(), "xdg-open.log")
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", xLog)
+        ' A new window: after an update the default one ends the process on closing, without asking.
+        Dim xForm As DalroTor.FrmPrincipal = Ui.Hacer(Function() New DalroTor.FrmPrincipal)
+        Ui.Mensajes.Clear()
+        Ui.Contestar("No")
+        Ui.Hacer(Sub()
+                     xForm.Show()
+                     Dim xClic = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                     For Each xEnlace In {xForm.LinkWeb, xForm.LinkMail}
+                         xClic.Invoke(xEnlace, {New LinkLabelLinkClickedEventArgs(xEnlace.Links(0))})
+                     Next
+                     xForm.BtnCancelar.PerformClick()
+                     Assert.True(xForm.Visible)
+                     xForm.Hide()
+                 End Sub)
+        Assert.Equal({"¿ Esta seguro de salir del Actualizador de Zallefen® ?"}, Ui.Mensajes)
+        Ui.Esperar(Function() File.Exists(xLog) AndAlso File.ReadAllLines(xLog).Length = 2)
+        Assert.Equal({"http://www.vendor.example", "mailto:info@vendor.example?subject=Mail desde Actualizador Zallefen"}, File.ReadAllLines(xLog).OrderBy(Function(l) l))
     End Sub
 
 End Class

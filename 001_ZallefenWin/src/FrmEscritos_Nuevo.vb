@@ -257,7 +257,7 @@ Partial Public Class FrmEscritos_Nuevo
                         End If
                     End While
                 Else
-                    If xTipoImpresion = "pares" Then
+                    If xTipoImpresion = "pares" AndAlso u > 1 Then
                         ' Starts on page 2 and copies 2, 4, 6... With u = 5, pages 2 and 4 are
                         ' copied and the loop exits at i = 5.
                         i = 1
