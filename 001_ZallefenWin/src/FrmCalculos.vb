@@ -203,9 +203,9 @@ Public Class FrmCalculos
         Remuneracion = FormatNumber(SueldoB / 365 * 30.4, 2)
         Edad = CType(TxtLRT2.Text, Integer)
         Porcentaje = CDbl(TxtLRT3.Text) / 100
-        ' CDbl reads the text in the current culture, so the default "2,24" means 2.24 only where
-        ' the comma is the decimal separator.
-        RipteIndex = CDbl(TxtLRT4.Text)
+        ' The index takes "," or "." as its decimal separator in any culture, so the default "2,24"
+        ' is 2.24 (CDbl would read it as 224 where the comma groups thousands).
+        RipteIndex = Double.Parse(TxtLRT4.Text.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
 
         Result1 = Result1 & "Salario base: Total anual / 365 x 30,4 = $ " & Remuneracion & vbCrLf & vbCrLf
         Result1 = Result1 & "Indemnización resultante:" & vbCrLf
