@@ -113,6 +113,8 @@ Public Class FrmContactos_Importar
 
             'Agregamos Registros
             For i = 1 To TxtContenido.Lines.Length - 1
+                ' Empty lines, such as the one after a final line break, hold no contact.
+                If TxtContenido.Lines.GetValue(i) = "" Then Continue For
 
                 ' This is a plain split on commas with no quoting rules. A quoted field that
                 ' contains a comma becomes two cells.
@@ -166,9 +168,7 @@ Public Class FrmContactos_Importar
                             ProgressBar1.Maximum = DataGridView1.Rows.Count
                             ProgressBar1.Visible = True
 
-                            ' The last grid row is never imported. When the file ends with a line
-                            ' break, that row comes from the empty final line and holds only "-".
-                            For i = 0 To DataGridView1.Rows.Count - 2
+                            For i = 0 To DataGridView1.Rows.Count - 1
 
                                 ProgressBar1.Value = i
                                 Me.Cursor = Cursors.WaitCursor

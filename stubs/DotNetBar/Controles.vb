@@ -110,10 +110,11 @@ Namespace DevComponents.DotNetBar
     End Class
 
     ''' <summary>A panel with a title bar showing TitleText; a click on the title collapses it to its
-    ''' title or expands it back to ExpandedBounds.</summary>
+    ''' title (its content hidden) or expands it back to ExpandedBounds.</summary>
     Public Class ExpandablePanel
         Inherits PanelEx
         Private xTitulo As String, xAlto As Integer = 26, xExpandido As Boolean = True, xColapsado As Rectangle
+        Private xOcultos As New List(Of Control)
         Public Property TitleStyle As New ElementStyle : Public Property CollapseDirection As eCollapseDirection
         Public Property ExpandButtonAlignment As eTitleButtonAlignment : Public Property ExpandButtonVisible As Boolean = True
         Public Property ExpandOnTitleClick As Boolean : Public Property ExpandedBounds As Rectangle
@@ -154,9 +155,15 @@ Namespace DevComponents.DotNetBar
                     xColapsado = Bounds
                     If Not ExpandedBounds.IsEmpty Then Bounds = ExpandedBounds
                     BringToFront()
+                    For Each xC In xOcultos : xC.Visible = True : Next
+                    xOcultos.Clear()
                 Else
                     ExpandedBounds = Bounds
                     Bounds = If(xColapsado.IsEmpty, New Rectangle(Location, New Size(Width, xAlto)), xColapsado)
+                    ' Hides the shown children (all of them before the form shows); Mono's DataGridView
+                    ' also throws when painted narrower than its row headers.
+                    xOcultos = Controls.Cast(Of Control).Where(Function(c) c.Visible OrElse Not Visible).ToList
+                    For Each xC In xOcultos : xC.Visible = False : Next
                 End If
                 Invalidate()
             End Set
