@@ -23,7 +23,7 @@ Public Module Servidor
         Dim xExe As String = Path.GetFullPath(Path.Combine(Application.StartupPath, "../../stubs/Servidor/bin/Servidor.exe"))
         xProceso = Process.Start(New ProcessStartInfo("mono", """" & xExe & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         ' The run's end stops it too.
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() If xProceso IsNot Nothing Then xProceso.Kill()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If xProceso IsNot Nothing Then xProceso.Kill()
         Dim xLimite As Date = Now.AddSeconds(60)
         Do Until Responde()
             If Now > xLimite Then Throw New TimeoutException("Servidor")
