@@ -83,6 +83,22 @@ Namespace DevComponents.DotNetBar
     Public Class LabelX
         Inherits Label
         Public Property BackgroundStyle As New ElementStyle : Public Property TextLineAlignment As StringAlignment
+        Private xTexto As String
+
+        ''' <summary>The text with its markup (b, br...); the label shows it without the tags.</summary>
+        Public Overloads Property Text As String
+            Get
+                Return xTexto
+            End Get
+            Set(value As String)
+                xTexto = value
+                MyBase.Text = SinMarcas(value)
+            End Set
+        End Property
+
+        Friend Shared Function SinMarcas(ByVal xfTexto As String) As String
+            Return System.Text.RegularExpressions.Regex.Replace(If(xfTexto, ""), "<[^>]+>", "")
+        End Function
     End Class
 
     ''' <summary>A panel that shows its Text, placed by Style.Alignment.</summary>
@@ -105,7 +121,7 @@ Namespace DevComponents.DotNetBar
             Dim xFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis
             If Style.Alignment = StringAlignment.Center Then xFlags = xFlags Or TextFormatFlags.HorizontalCenter
             If Style.Alignment = StringAlignment.Far Then xFlags = xFlags Or TextFormatFlags.Right
-            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, xFlags)
+            TextRenderer.DrawText(e.Graphics, LabelX.SinMarcas(Text), Font, ClientRectangle, ForeColor, xFlags)
         End Sub
     End Class
 
