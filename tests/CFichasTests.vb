@@ -6,10 +6,7 @@ Public Class CFichasTests
 
     ''' <summary>A fresh folder after FrmSplash's database upgrade steps (CSQLite), with one case file.</summary>
     Private Function Preparar(ByRef xfCab As CFichas.xFichaCab) As CFichas
-        Carpeta.Nueva()
-        Dim xPasos As New CSQLite
-        xPasos.CampoSincroFichasCab() : xPasos.CampoFueroFicha() : xPasos.TablaFichasIntervienen()
-        xPasos.CampoAvanceyAlertaFicha() : xPasos.CampoFechaMod()
+        Carpeta.Actualizada()
         Dim xDatos As New CFichas
         xfCab = New CFichas.xFichaCab With {.caratula = "PAZ c/ SOSA s/ DAÑOS", .expediente = "123/2026", .estado = "ACTIVO", .avance = "EN TRAMITE"}
         Assert.True(xDatos.ActualizarCabFicha(False, xfCab))

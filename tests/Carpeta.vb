@@ -20,6 +20,14 @@ Public Module Carpeta
         Return xDir
     End Function
 
+    ''' <summary>A fresh folder after FrmSplash's database upgrade steps (CSQLite), as the program has it.</summary>
+    Public Sub Actualizada()
+        Nueva()
+        Dim xDatos As New CSQLite
+        xDatos.CampoSincroContacto() : xDatos.CampoSincroFichasCab() : xDatos.CampoFueroFicha() : xDatos.CampoClasificacionContacto()
+        xDatos.TablaFichasIntervienen() : xDatos.CampoAvanceyAlertaFicha() : xDatos.ArreglarCalendario() : xDatos.CampoFechaMod()
+    End Sub
+
     ''' <summary>A file of the build's output folder.</summary>
     Public Function Programa(ByVal xfRuta As String) As String
         Return Path.Combine(Path.GetDirectoryName(GetType(CBase).Assembly.Location), xfRuta)

@@ -11,17 +11,9 @@ Public Class ContactosListaTests
 
     ''' <summary>A fresh folder after FrmSplash's database upgrade steps, with the program's config.xml.</summary>
     Private Sub Nueva()
-        Carpeta.Nueva()
-        Dim xDatos As New CSQLite
-        xDatos.CampoSincroContacto() : xDatos.CampoSincroFichasCab() : xDatos.CampoFueroFicha() : xDatos.CampoClasificacionContacto()
-        xDatos.TablaFichasIntervienen() : xDatos.CampoAvanceyAlertaFicha() : xDatos.ArreglarCalendario() : xDatos.CampoFechaMod()
+        Carpeta.Actualizada()
         File.Copy(Programa("config.xml"), "config.xml")
     End Sub
-
-    ''' <summary>The control of a form or of a DotNetBar item, found by name.</summary>
-    Private Function Hallar(Of T As Control)(ByVal xfForm As Form, ByVal xfNombre As String) As T
-        Return DirectCast(xfForm.Controls.Find(xfNombre, True)(0), T)
-    End Function
 
     Private Function Todos(ByVal xfControl As Control) As IEnumerable(Of Control)
         Return xfControl.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Todos(c)))

@@ -15,18 +15,6 @@ Imports DevExpress.XtraPrinting
 ''' </summary>
 Public Class EscritosTests
 
-    ''' <summary>A fresh folder after FrmSplash's database upgrade steps.</summary>
-    Private Sub Nueva()
-        Carpeta.Nueva()
-        Dim xDatos As New CSQLite
-        xDatos.CampoSincroContacto() : xDatos.CampoSincroFichasCab() : xDatos.CampoFueroFicha() : xDatos.CampoClasificacionContacto()
-        xDatos.TablaFichasIntervienen() : xDatos.CampoAvanceyAlertaFicha() : xDatos.ArreglarCalendario() : xDatos.CampoFechaMod()
-    End Sub
-
-    Private Function Boton(ByVal xfForm As Form, ByVal xfNombre As String) As Button
-        Return DirectCast(xfForm.Controls.Find(xfNombre, True)(0), Button)
-    End Function
-
     Private Function Caja(ByVal xfEditor As FrmEscritos_Nuevo) As RichTextBox
         Return DirectCast(xfEditor.Richeditcontrol1.Controls(0), RichTextBox)
     End Function
@@ -37,7 +25,7 @@ Public Class EscritosTests
 
     ''' <summary>Opens xfArchivo with BtnAbrirEscrito, choosing file type xfTipo (1 to 5) in the dialog.</summary>
     Private Sub Abrir(ByVal xfEditor As FrmEscritos_Nuevo, ByVal xfArchivo As String, ByVal xfTipo As Integer)
-        Ui.Lanzar(Sub() Boton(xfEditor, "BtnAbrirEscrito").PerformClick())
+        Ui.Lanzar(Sub() Hallar(Of Button)(xfEditor, "BtnAbrirEscrito").PerformClick())
         Dim xDialogo As Form = Nothing
         Ui.Esperar(Function()
                        xDialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
@@ -77,7 +65,7 @@ Public Class EscritosTests
 
     ''' <summary>Prints through FrmEscritos_Imprimir with its page option xfOpcion and doble faz xfDobleFaz.</summary>
     Private Function Opciones(ByVal xfEditor As FrmEscritos_Nuevo, ByVal xfOpcion As Func(Of FrmEscritos_Imprimir, RadioButton), ByVal xfDobleFaz As Boolean) As Integer()
-        Ui.Hacer(Sub() Boton(xfEditor, "BtnImprimir").PerformClick())
+        Ui.Hacer(Sub() Hallar(Of Button)(xfEditor, "BtnImprimir").PerformClick())
         Dim xOpciones As FrmEscritos_Imprimir = Ui.Ventana(Of FrmEscritos_Imprimir)()
         Assert.Equal({"5", "2", "5", "2"}, Ui.Hacer(Function() {xOpciones.TxtMargSup.Text, xOpciones.TxtMargInf.Text, xOpciones.TxtMargIzq.Text, xOpciones.TxtMargDer.Text}))
         Ui.Lanzar(Sub()
@@ -92,15 +80,15 @@ Public Class EscritosTests
 
     <Fact>
     Public Sub Escritos_AcordadasPaginasImpresionYAbrir()
-        Nueva()
+        Carpeta.Actualizada()
         File.WriteAllText("prueba.rtf", "{\rtf1\ansi{\fonttbl{\f0 Times New Roman;}}\f0\fs24 Texto {\b RTF} de prueba\par\qr Derecha\par}")
         Dim xFichas As FrmFichas_ABM = Ui.Hacer(Function() ZallefenWin.My.MyProject.Forms.FrmFichas_ABM)
         Ui.Hacer(Sub()
                      xFichas.Show()
                      xFichas.TxtActor.Text = "PAZ" : xFichas.TxtDemandado.Text = "SOSA" : xFichas.TxtProceso.Text = "DAÑOS"
                      xFichas.TxtExpediente.Text = "9/2026" : xFichas.TxtJuzgado.Text = "Juzgado Civil 3"
-                     Boton(xFichas, "BtnGuardar").PerformClick()
-                     Boton(xFichas, "BtnEscrito").PerformClick()
+                     Hallar(Of Button)(xFichas, "BtnGuardar").PerformClick()
+                     Hallar(Of Button)(xFichas, "BtnEscrito").PerformClick()
                  End Sub)
         Dim xEditor As FrmEscritos_Nuevo = Ui.Ventana(Of FrmEscritos_Nuevo)()
         Dim xPaginas As Func(Of String) = Function() xEditor.LblPaginas.Text
@@ -114,12 +102,12 @@ Public Class EscritosTests
                  End Sub)
         Assert.Equal("  Paginas 2", Ui.Hacer(xPaginas))
         Ui.Hacer(Sub()
-                     Boton(xEditor, "BtnAcorSCJN").PerformClick()
+                     Hallar(Of Button)(xEditor, "BtnAcorSCJN").PerformClick()
                      Caja(xEditor).AppendText(" ")
                  End Sub)
         Assert.Equal((PaperKind.Legal, "  Paginas 1"), Ui.Hacer(Function() (xPapel(), xPaginas())))
         Ui.Hacer(Sub()
-                     Boton(xEditor, "BtnAcorSCBA").PerformClick()
+                     Hallar(Of Button)(xEditor, "BtnAcorSCBA").PerformClick()
                      Caja(xEditor).AppendText(" ")
                  End Sub)
         Assert.Equal((PaperKind.A4, "  Paginas 2"), Ui.Hacer(Function() (xPapel(), xPaginas())))
@@ -145,13 +133,13 @@ Public Class EscritosTests
 
     <Fact>
     Public Sub Imprimir_PaginasElegidasYMargenesEspejados()
-        Nueva()
+        Carpeta.Actualizada()
         File.WriteAllText("largo.txt", String.Join(vbLf, Enumerable.Range(1, 200).Select(Function(n) "Renglon " & n)))
         File.WriteAllText("corto.txt", "Una sola pagina")
         Dim xEditor As FrmEscritos_Nuevo = Ui.Hacer(Function() ZallefenWin.My.MyProject.Forms.FrmEscritos_Nuevo)
         Ui.Hacer(Sub() xEditor.Show())
         Abrir(xEditor, "largo.txt", 5)
-        Ui.Hacer(Sub() Boton(xEditor, "BtnAcorSCBA").PerformClick())
+        Ui.Hacer(Sub() Hallar(Of Button)(xEditor, "BtnAcorSCBA").PerformClick())
         Dim xImprimir = Function(xfTipo As String, xfDobleFaz As Boolean)
                             Ui.Lanzar(Sub() xEditor.IMPRIMIR(xfTipo, 5, 2, 5, 2, xfDobleFaz, False, "pie"))
                             Return Hojas()

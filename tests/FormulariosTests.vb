@@ -10,39 +10,26 @@ Imports ZallefenWin
 ''' </summary>
 Public Class FormulariosTests
 
-    ''' <summary>A fresh folder after FrmSplash's database upgrade steps.</summary>
-    Private Sub Nueva()
-        Carpeta.Nueva()
-        Dim xDatos As New CSQLite
-        xDatos.CampoSincroContacto() : xDatos.CampoSincroFichasCab() : xDatos.CampoFueroFicha() : xDatos.CampoClasificacionContacto()
-        xDatos.TablaFichasIntervienen() : xDatos.CampoAvanceyAlertaFicha() : xDatos.ArreglarCalendario() : xDatos.CampoFechaMod()
-    End Sub
-
-    ''' <summary>The button of a control or of a DotNetBar/DevExpress item, found by name.</summary>
-    Private Function Boton(ByVal xfForm As Form, ByVal xfNombre As String) As Button
-        Return DirectCast(xfForm.Controls.Find(xfNombre, True)(0), Button)
-    End Function
-
     Private Function Columna(ByVal xfGrilla As DataGridView, ByVal xfCampo As String) As String()
         Return xfGrilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.DataBoundItem(xfCampo).ToString).ToArray
     End Function
 
     <Fact>
     Public Sub Contactos_AgregarYModificarDesdeLaLista()
-        Nueva()
+        Carpeta.Actualizada()
         File.WriteAllText("config.xml", "<zallefen><contactos><grilla>1-1-1-1-1-1-1-1-1-1</grilla></contactos></zallefen>")
         Dim xLista As FrmContactos_Lista = Ui.Hacer(Function() ZallefenWin.My.MyProject.Forms.FrmContactos_Lista)
         Ui.Hacer(Sub() xLista.Show())
-        Ui.Lanzar(Sub() Boton(xLista, "BtnAgregar").PerformClick())
+        Ui.Lanzar(Sub() Hallar(Of Button)(xLista, "BtnAgregar").PerformClick())
         Dim xAbm As FrmContactos_ABM = Ui.Ventana(Of FrmContactos_ABM)()
         Ui.Mensajes.Clear()
         Ui.Hacer(Sub()
-                     Boton(xAbm, "BtnGuardar").PerformClick()
+                     Hallar(Of Button)(xAbm, "BtnGuardar").PerformClick()
                      xAbm.TxtNombres.Text = "Ana"
-                     Boton(xAbm, "BtnGuardar").PerformClick()
+                     Hallar(Of Button)(xAbm, "BtnGuardar").PerformClick()
                      xAbm.TxtApellidos.Text = "Paz"
                      xAbm.TxtEmail.Text = "ana@correo.example"
-                     Boton(xAbm, "BtnGuardar").PerformClick()
+                     Hallar(Of Button)(xAbm, "BtnGuardar").PerformClick()
                  End Sub)
         Ui.Terminar()
         Assert.Equal({"Ingrese el Nombre del Contácto.", "Ingrese el Apellido del Contácto.", "Se actualizo el registro."}, Ui.Mensajes)
@@ -52,22 +39,22 @@ Public Class FormulariosTests
         ' Modificar opens the selected contact; saving updates it, and the next Agregar starts empty.
         Ui.Lanzar(Sub()
                       xLista.GridContactos.Rows(0).Selected = True
-                      Boton(xLista, "BtnModificar").PerformClick()
+                      Hallar(Of Button)(xLista, "BtnModificar").PerformClick()
                   End Sub)
         xAbm = Ui.Ventana(Of FrmContactos_ABM)()
         Ui.Hacer(Sub()
                      Assert.Equal("Ana", xAbm.TxtNombres.Text)
                      xAbm.TxtApellidos.Text = "Paz Gil"
-                     Boton(xAbm, "BtnGuardar").PerformClick()
+                     Hallar(Of Button)(xAbm, "BtnGuardar").PerformClick()
                  End Sub)
         Ui.Terminar()
         Assert.Equal({"Paz Gil"}, Ui.Hacer(Function() Columna(xLista.GridContactos, "apellidos")))
         Assert.Equal("ana@correo.example", Ui.Hacer(Function() xLista.LinkEmail.Text))
-        Ui.Lanzar(Sub() Boton(xLista, "BtnAgregar").PerformClick())
+        Ui.Lanzar(Sub() Hallar(Of Button)(xLista, "BtnAgregar").PerformClick())
         xAbm = Ui.Ventana(Of FrmContactos_ABM)()
         Ui.Hacer(Sub()
                      Assert.Equal("", xAbm.TxtNombres.Text)
-                     Boton(xAbm, "BtnCancelar").PerformClick()
+                     Hallar(Of Button)(xAbm, "BtnCancelar").PerformClick()
                  End Sub)
         Ui.Terminar()
         Ui.Hacer(Sub() xLista.Close())
@@ -80,29 +67,29 @@ Public Class FormulariosTests
                      xFichas.Show()
                      xFichas.TxtActor.Text = "PAZ" : xFichas.TxtDemandado.Text = "SOSA" : xFichas.TxtProceso.Text = "DAÑOS"
                      xFichas.TxtExpediente.Text = "123/2026" : xFichas.TxtJuzgado.Text = "Juzgado Civil 3" : xFichas.CmbFuero.SelectedItem = "CIVIL"
-                     Boton(xFichas, "BtnGuardar").PerformClick()
+                     Hallar(Of Button)(xFichas, "BtnGuardar").PerformClick()
                  End Sub)
         Return xFichas
     End Function
 
     <Fact>
     Public Sub Fichas_PersonaAgregadaSeVeEnLaFicha()
-        Nueva()
+        Carpeta.Actualizada()
         Ui.Mensajes.Clear()
         Dim xFichas As FrmFichas_ABM = FichaNueva()
         Assert.Equal({"PAZ c/ SOSA s/ DAÑOS"}, Ui.Hacer(Function() Columna(xFichas.GridFichas, "caratula")))
         Assert.Equal({"CIVIL", "ACTIVO", "EN TRAMITE"}, Consulta("usuario", "SELECT fuero, estado, avance FROM fichas_cab").Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray)
-        Ui.Lanzar(Sub() Boton(xFichas, "BtnPersona").PerformClick())
+        Ui.Lanzar(Sub() Hallar(Of Button)(xFichas, "BtnPersona").PerformClick())
         Dim xPersona As FrmFichas_Intervienen = Ui.Ventana(Of FrmFichas_Intervienen)()
         Ui.Hacer(Sub()
                      xPersona.TxtNombre.Text = "Ana Paz"
-                     Boton(xPersona, "BtnAgregar").PerformClick()
+                     Hallar(Of Button)(xPersona, "BtnAgregar").PerformClick()
                  End Sub)
         Ui.Terminar()
         Assert.Equal({"Ana Paz"}, Ui.Hacer(Function() Columna(xFichas.GridPersonas, "contacto")))
         ' A new case file starts empty; picking the saved one shows it again.
         Ui.Hacer(Sub()
-                     Boton(xFichas, "BtnNueva").PerformClick()
+                     Hallar(Of Button)(xFichas, "BtnNueva").PerformClick()
                      Assert.Equal(0, xFichas.GridPersonas.Rows.Count)
                      xFichas.CargarFicha(xFichas.GridFichas.Rows(0).DataBoundItem("id_fichacab").ToString)
                      Assert.Equal("SOSA", xFichas.TxtDemandado.Text)
@@ -113,22 +100,22 @@ Public Class FormulariosTests
 
     <Fact>
     Public Sub Escritos_NuevoGuardadoCerradoYReabierto()
-        Nueva()
+        Carpeta.Actualizada()
         Dim xFichas As FrmFichas_ABM = FichaNueva()
         Dim xID As String = CStr(Consulta("usuario", "SELECT id_fichacab FROM fichas_cab").Rows(0)(0))
         Dim xDir As String = Application.StartupPath & "/fichas/" & xID
         Try
-            Ui.Hacer(Sub() Boton(xFichas, "BtnEscrito").PerformClick())
+            Ui.Hacer(Sub() Hallar(Of Button)(xFichas, "BtnEscrito").PerformClick())
             Dim xEditor As FrmEscritos_Nuevo = Ui.Ventana(Of FrmEscritos_Nuevo)()
             Dim xTexto As Func(Of String) = Function() xEditor.Richeditcontrol1.Controls(0).Text
             Assert.Contains("'PAZ c/ SOSA s/ DAÑOS' (EXPEDIENTE N° :123/2026)", Ui.Hacer(xTexto))
             Ui.Hacer(Sub() DirectCast(xEditor.Richeditcontrol1.Controls(0), RichTextBox).AppendText(vbLf & "Texto propio"))
-            Ui.Lanzar(Sub() Boton(xEditor, "BtnGuardar").PerformClick())
+            Ui.Lanzar(Sub() Hallar(Of Button)(xEditor, "BtnGuardar").PerformClick())
             Dim xGuardar As FrmEscritos_Guardar = Ui.Ventana(Of FrmEscritos_Guardar)()
             Ui.Mensajes.Clear()
             Ui.Hacer(Sub()
                          xGuardar.TxtNombre.Text = "Demanda"
-                         Boton(xGuardar, "BtnGuardar").PerformClick()
+                         Hallar(Of Button)(xGuardar, "BtnGuardar").PerformClick()
                      End Sub)
             Ui.Terminar()
             Assert.Equal({"Se guardo el Escrito."}, Ui.Mensajes)
@@ -143,14 +130,14 @@ Public Class FormulariosTests
             Ui.Hacer(Sub()
                          xFichas.ActualizarRenglones()
                          xFichas.GridRenglones.Rows(0).Selected = True
-                         Boton(xFichas, "BtnAbrirEscrito").PerformClick()
+                         Hallar(Of Button)(xFichas, "BtnAbrirEscrito").PerformClick()
                      End Sub)
             xEditor = Ui.Ventana(Of FrmEscritos_Nuevo)()
             Assert.EndsWith("JUZ/TRIB : Juzgado Civil 3" & vbLf & "Texto propio", Ui.Hacer(xTexto))
             Ui.Mensajes.Clear()
             Ui.Hacer(Sub()
                          DirectCast(xEditor.Richeditcontrol1.Controls(0), RichTextBox).AppendText(" y cambio")
-                         Boton(xEditor, "BtnGuardar").PerformClick()
+                         Hallar(Of Button)(xEditor, "BtnGuardar").PerformClick()
                      End Sub)
             Assert.Equal({"Se guardo el Escrito."}, Ui.Mensajes)
             Assert.EndsWith("Texto propio y cambio", File.ReadAllText(xDir & "/Demanda.fjs"))
@@ -169,7 +156,7 @@ Public Class FormulariosTests
 
     <Fact>
     Public Sub LegislacionView_MuestraElDocumentoPrevisto()
-        Nueva()
+        Carpeta.Actualizada()
         Using xConex As New SQLiteConnection(New CBase().CadenadeConeccion("leyes"))
             xConex.Open()
             Dim xCmd As New SQLiteCommand("CREATE TABLE legislacion (id TEXT, tipo TEXT, nro TEXT, pdf BLOB); INSERT INTO legislacion VALUES ('l-1', 'LEY', '20744', @pdf)", xConex)
@@ -181,7 +168,7 @@ Public Class FormulariosTests
                      xLeg.Show()
                      xLeg.TxtBusqueda.Text = "207"
                      xLeg.BtnBuscar.PerformClick()
-                     Boton(xLeg, "BtnVer").PerformClick()
+                     Hallar(Of Button)(xLeg, "BtnVer").PerformClick()
                      Dim xVista As FrmLegislacionView = ZallefenWin.My.MyProject.Forms.FrmLegislacionView
                      Assert.True(xVista.Visible)
                      Dim xVisor As Control = xVista.AxAcroPDF1

@@ -11,14 +11,6 @@ Imports ZallefenWin
 ''' </summary>
 Public Class ModulosTests
 
-    ''' <summary>A fresh folder after FrmSplash's database upgrade steps.</summary>
-    Private Sub Nueva()
-        Carpeta.Nueva()
-        Dim xDatos As New CSQLite
-        xDatos.CampoSincroContacto() : xDatos.CampoSincroFichasCab() : xDatos.CampoFueroFicha() : xDatos.CampoClasificacionContacto()
-        xDatos.TablaFichasIntervienen() : xDatos.CampoAvanceyAlertaFicha() : xDatos.ArreglarCalendario() : xDatos.CampoFechaMod()
-    End Sub
-
     ''' <summary>Shows a new FrmPrincipal; the version notice, shown when a server answers, is closed.</summary>
     Private Function Principal() As FrmPrincipal
         Return Ui.Hacer(Function()
@@ -34,7 +26,7 @@ Public Class ModulosTests
 
     ''' <summary>Clicks the button of a control or of a DotNetBar item, found by name.</summary>
     Private Sub Clic(ByVal xfForm As Control, ByVal xfNombre As String)
-        DirectCast(xfForm.Controls.Find(xfNombre, True)(0), Button).PerformClick()
+        Hallar(Of Button)(xfForm, xfNombre).PerformClick()
     End Sub
 
     ''' <summary>Selects item xfIndice (none when negative) and double-clicks the list.</summary>
@@ -46,7 +38,7 @@ Public Class ModulosTests
 
     <Fact>
     Public Sub Calculos_LiquidacionesCopiaImpresionYCalculadora()
-        Nueva()
+        Carpeta.Actualizada()
         Dim xPrincipal As FrmPrincipal = Principal()
         Dim xCalc As FrmCalculos = Nothing
         Ui.Mensajes.Clear()
@@ -137,7 +129,7 @@ Public Class ModulosTests
 
     <Fact>
     Public Sub Legislacion_AtajosDeCodigosYConstitucionesEImpresion()
-        Nueva()
+        Carpeta.Actualizada()
         Using xConex As New SQLiteConnection(New CBase().CadenadeConeccion("leyes"))
             xConex.Open()
             Call New SQLiteCommand("CREATE TABLE legislacion (id TEXT, tipo TEXT, nro TEXT, pdf BLOB)", xConex).ExecuteNonQuery()
@@ -172,7 +164,7 @@ Public Class ModulosTests
 
     <Fact>
     Public Sub Eventos_VentanaDeImpresionConLosEventos()
-        Nueva()
+        Carpeta.Actualizada()
         Dim xCal As New CCalendario
         Dim xNuevo As Action(Of String, String, String) = Sub(xfTitulo, xfFecha, xfEstado) xCal.ActualizarEvento(False, New CCalendario.xEvento With {
             .fecha_desde = xfFecha, .hora_desde = "9:00", .fecha_hasta = xfFecha, .hora_hasta = "10:00", .titulo = xfTitulo, .descripcion = "-",
@@ -198,7 +190,7 @@ Public Class ModulosTests
 
     <Fact>
     Public Sub Web_PortalesEnlacesOdmynYClub()
-        Nueva()
+        Carpeta.Actualizada()
         Dim xLog As String = Path.GetFullPath("xdg-open.log")
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", xLog)
         Dim xPrincipal As FrmPrincipal = Principal()

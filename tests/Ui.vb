@@ -98,6 +98,11 @@ Public Module Ui
         Return xForm
     End Function
 
+    ''' <summary>The control of a form, or the one a DotNetBar or DevExpress item shows, found by name.</summary>
+    Public Function Hallar(Of T As Control)(ByVal xfForm As Control, ByVal xfNombre As String) As T
+        Return DirectCast(xfForm.Controls.Find(xfNombre, True)(0), T)
+    End Function
+
     ''' <summary>Presses a button of the open message box, if there is one; always False.</summary>
     Private Function Responder() As Boolean
         For Each xForm As Form In Application.OpenForms.Cast(Of Form).ToList
