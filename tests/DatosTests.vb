@@ -28,7 +28,7 @@ Public Class DatosTests
         Dim xSincro As CSincro = NuevaSincro()
         Assert.Equal({"PAZ c/ SOSA s/ DAÑOS"}, Columna(xSincro.FichaResumen(), "caratula"))
         Dim xCab As CFichas.xFichaCab = xSincro.FichasCabDatos("f-2")
-        Assert.Equal({"f-2", "2025", "Juzgado Laboral 1", "ROCA c/ GIL s/ DESPIDO", "LABORAL", "ARCHIVADO"}, {xCab.Id_fichacab, xCab.anio, xCab.juzgado, xCab.caratula, xCab.fuero, xCab.estado})
+        Assert.Equal({"f-2", "2025", "Juzgado Laboral 1", "77/2025", "ROCA c/ GIL s/ DESPIDO", "LABORAL", "ARCHIVADO"}, {xCab.Id_fichacab, xCab.anio, xCab.juzgado, xCab.expediente, xCab.caratula, xCab.fuero, xCab.estado})
         Assert.Equal(New Date(2025, 8, 10), CDate(xCab.fecha_inicio))
         Assert.Null(xSincro.FichasCabDatos("no-existe").Id_fichacab)
         Assert.True(xSincro.EliminarFichaCabs("f-1"))

@@ -305,6 +305,7 @@ Public Class CSincro
                     xxFichaCab.anio = xDs.Tables.Item(0).Rows(0).Item("anio")
                     xxFichaCab.juzgado = xDs.Tables.Item(0).Rows(0).Item("juzgado")
                     xxFichaCab.materia = xDs.Tables.Item(0).Rows(0).Item("materia")
+                    xxFichaCab.expediente = xDs.Tables.Item(0).Rows(0).Item("expediente")
                     xxFichaCab.pri_instancia = xDs.Tables.Item(0).Rows(0).Item("pri_instancia")
                     xxFichaCab.seg_instancia = xDs.Tables.Item(0).Rows(0).Item("seg_instancia")
                     xxFichaCab.ter_instancia = xDs.Tables.Item(0).Rows(0).Item("ter_instancia")
