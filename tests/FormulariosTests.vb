@@ -94,8 +94,20 @@ Public Class FormulariosTests
                      xFichas.CargarFicha(xFichas.GridFichas.Rows(0).DataBoundItem("id_fichacab").ToString)
                      Assert.Equal("SOSA", xFichas.TxtDemandado.Text)
                      Assert.Equal(1, xFichas.GridPersonas.Rows.Count)
-                     xFichas.Close()
                  End Sub)
+        ' The highlighted case file is the one shown: a second one saved, none in the form reopened.
+        Dim xResaltada As Func(Of FrmFichas_ABM, String()) = Function(f) f.GridFichas.SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.DataBoundItem("caratula"))).ToArray
+        Ui.Hacer(Sub()
+                     Hallar(Of Button)(xFichas, "BtnNueva").PerformClick()
+                     xFichas.TxtActor.Text = "ROCA" : xFichas.TxtDemandado.Text = "GIL" : xFichas.TxtProceso.Text = "DESPIDO"
+                     Hallar(Of Button)(xFichas, "BtnGuardar").PerformClick()
+                 End Sub)
+        Assert.Equal({"ROCA c/ GIL s/ DESPIDO"}, Ui.Hacer(Function() xResaltada(xFichas)))
+        Ui.Hacer(Sub() xFichas.Close())
+        xFichas = Ui.Hacer(Function() ZallefenWin.My.MyProject.Forms.FrmFichas_ABM)
+        Ui.Hacer(Sub() xFichas.Show())
+        Assert.Empty(Ui.Hacer(Function() xResaltada(xFichas)))
+        Ui.Hacer(Sub() xFichas.Close())
     End Sub
 
     <Fact>

@@ -22,11 +22,14 @@ Public Class FrmFichas_ABM
     End Sub
 
     Private Sub GridFichas_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles GridFichas.DataBindingComplete
-        ' The grid selects its first row on binding; only the case file shown stays selected.
-        GridFichas.ClearSelection()
-        For Each xFila As DataGridViewRow In GridFichas.Rows
-            If xFila.DataBoundItem("id_fichacab").ToString = xID Then xFila.Selected = True
-        Next
+        ' The grid selects its first row on binding (Mono after this event, so the selection waits
+        ' for it); only the case file shown stays selected.
+        BeginInvoke(New MethodInvoker(Sub()
+                                          GridFichas.ClearSelection()
+                                          For Each xFila As DataGridViewRow In GridFichas.Rows
+                                              If xFila.DataBoundItem("id_fichacab").ToString = xID Then xFila.Selected = True
+                                          Next
+                                      End Sub))
     End Sub
 
     Private Sub GridFichas_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridFichas.CellClick
