@@ -112,8 +112,20 @@ Public Class EscritosTests
                  End Sub)
         Assert.Equal((PaperKind.A4, "  Paginas 2"), Ui.Hacer(Function() (xPapel(), xPaginas())))
 
-        ' Print options: doble faz swaps page 2's margins (left 2 cm); odd pages give page 1, even
+        ' Print options: an empty margin is refused with its message, the window staying open and
+        ' nothing printed; doble faz swaps page 2's margins (left 2 cm); odd pages give page 1, even
         ' pages page 2.
+        Ui.Hacer(Sub() Hallar(Of Button)(xEditor, "BtnImprimir").PerformClick())
+        Dim xOpciones As FrmEscritos_Imprimir = Ui.Ventana(Of FrmEscritos_Imprimir)()
+        Ui.Mensajes.Clear()
+        Ui.Lanzar(Sub()
+                      xOpciones.TxtMargSup.Text = ""
+                      xOpciones.ButtonX1.PerformClick()
+                  End Sub)
+        Ui.Terminar()
+        Assert.Equal({"Verifique el valor del Margen Superior."}, Ui.Mensajes)
+        Assert.True(Ui.Hacer(Function() xOpciones.Visible AndAlso Not Application.OpenForms.OfType(Of VistaPrevia).Any))
+        Ui.Hacer(Sub() xOpciones.Close())
         Dim xCopia As Func(Of String) = Function() xEditor.RichEditControl2.Controls(0).Text
         Assert.Equal({5, 2}, Opciones(xEditor, Function(o) o.OpcPaginas1, True))
         Assert.Equal({5}, Opciones(xEditor, Function(o) o.OpcPaginas2, True))

@@ -15,8 +15,9 @@ Public Class FrmEscritos_Imprimir
     End Sub
 
     Private Sub ButtonX1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonX1.Click
-        ' CSng parses with the current culture, so an empty or non-numeric margin raises
-        ' InvalidCastException here. Margins are passed in the order top, bottom, left, right.
+        ' ValidarMargenes first checks that each margin is numeric, as CSng needs. Margins are
+        ' passed in the order top, bottom, left, right.
+        If Not ValidarMargenes() Then Exit Sub
         FrmEscritos_Nuevo.IMPRIMIR(xTipo, CSng(TxtMargSup.Text), CSng(TxtMargInf.Text), CSng(TxtMargIzq.Text), CSng(TxtMargDer.Text), ChkDobleFaz.Checked, ChkNumPage.Checked, xTipoNum)
         System.Windows.Forms.Application.DoEvents()
         Me.Close()
@@ -82,7 +83,7 @@ Public Class FrmEscritos_Imprimir
             MsgBox("Verifique el valor del Margen Izquierdo.")
             Return False
         Else
-
+            Return True
         End If
     End Function
     Private Sub OpcNumPie_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles OpcNumPie.CheckedChanged
