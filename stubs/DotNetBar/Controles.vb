@@ -78,6 +78,17 @@ Namespace DevComponents.DotNetBar
                 TextImageRelation = If(value = eImagePosition.Top, TextImageRelation.ImageAboveText, TextImageRelation.ImageBeforeText)
             End Set
         End Property
+
+        ''' <summary>
+        ''' Mono's Button draws its caption inside a 4-pixel border (at least a line of the font high)
+        ''' and leaves it out when it is taller; the real control draws it centred on the button.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Math.Max(ClientSize.Height - 8, Font.Height) < TextRenderer.MeasureText(Text, Font).Height Then
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+            End If
+        End Sub
     End Class
 
     Public Class LabelX
