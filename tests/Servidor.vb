@@ -24,11 +24,13 @@ Public Module Servidor
         xProceso = Process.Start(New ProcessStartInfo("mono", """" & xExe & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         ' The run's end stops it too.
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If xProceso IsNot Nothing Then xProceso.Kill()
-        Dim xLimite As Date = Now.AddSeconds(60)
-        Do Until Responde()
-            If Now > xLimite Then Throw New TimeoutException("Servidor")
-            Threading.Thread.Sleep(200)
-        Loop
+        ' Its own line says when it listens: a connection made while Mono's HttpListener is still
+        ' starting can end the server (EndPointListener accepts before its connection table exists).
+        Dim xLinea As String
+        Do
+            xLinea = xProceso.StandardOutput.ReadLine()
+            If xLinea Is Nothing Then Throw New InvalidOperationException("The server ended before listening.")
+        Loop Until xLinea.StartsWith("Servidor escuchando")
     End Sub
 
     ''' <summary>Stops the server that Iniciar started.</summary>
