@@ -15,17 +15,30 @@ Public Module Ui
     Private Sub Iniciar()
         If xAncla IsNot Nothing Then Return
         Dim xListo As New ManualResetEvent(False)
+        Dim xError As Exception = Nothing
         Dim xHilo As New Thread(Sub()
-                                    xAncla = New Control
-                                    xAncla.CreateControl()
-                                    Dim xH As IntPtr = xAncla.Handle
+                                    Try
+                                        Dim xControl As New Control
+                                        xControl.CreateControl()
+                                        Dim xH As IntPtr = xControl.Handle
+                                        xAncla = xControl
+                                    Catch ex As Exception
+                                        xError = ex
+                                    End Try
                                     xListo.Set()
-                                    Application.Run()
+                                    If xError Is Nothing Then Application.Run()
                                 End Sub)
         xHilo.SetApartmentState(ApartmentState.STA)
         xHilo.IsBackground = True
         xHilo.Start()
         xListo.WaitOne()
+        ' Mono's X11 driver at times cannot open the display (tests/run then runs the tests again).
+        If xError IsNot Nothing Then Throw New Exception("Ui: " & xError.ToString, xError)
+        ' Mono frees fonts while it ends the process: the window thread must not paint then.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            xAncla.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                            xHilo.Join(5000)
+                                                        End Sub
     End Sub
 
     ''' <summary>The buttons ("Yes", "No", "OK"...) to press in the next message boxes.</summary>
