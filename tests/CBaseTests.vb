@@ -12,6 +12,7 @@ Public Class CBaseTests
         Assert.True(xBase.GrabarEnBase("INSERT INTO contactos (id_contacto, apellidos) VALUES ('c-9', 'Paz')"))
         Assert.Equal("Paz", Consulta("usuario", "SELECT apellidos FROM contactos WHERE id_contacto = 'c-9'").Rows(0)(0))
         Assert.False(xBase.GrabarEnBase("INSERT INTO tabla_que_no_existe VALUES (1)"))
+        Assert.Equal(0, Abiertos("bases/zallefen.db"))
         Using xConex As New SQLiteConnection("Data Source=bases/zallefen.db;Version=3;")
             xConex.Open()
             Dim xCmd As New SQLiteCommand("SELECT count(*) FROM contactos", xConex)
@@ -30,6 +31,10 @@ Public Class CBaseTests
         Assert.Equal(1, xRev.Rows.Count)
         Assert.Equal(CStr(Now.Date), xRev.Rows(0)(0))
         Assert.True(xBase.GrabarEnSincro("DELETE FROM contactos WHERE id_contacto = 'c-1'"))
+        ' A failed statement, and SincroPrep once the password is gone, leave the file closed.
+        Assert.False(xBase.GrabarEnSincro("DELETE FROM tabla_que_no_existe"))
+        xBase.SincroPrep("")
+        Assert.Equal(0, Abiertos("temp/sincro.db"))
     End Sub
 
 End Class

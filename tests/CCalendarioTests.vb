@@ -36,6 +36,7 @@ Public Class CCalendarioTests
         Ui.Mensajes.Clear()
         Assert.False(Ui.Hacer(Function() xCal.ActualizarEvento(False, Evento("Sin alerta", "2026-01-10", ""))))
         Assert.Equal({"activar_alerta"}, Ui.Mensajes)
+        Assert.Equal(0, Abiertos("bases/zallefen.db"))
     End Sub
 
     <Fact>
@@ -49,6 +50,7 @@ Public Class CCalendarioTests
         Assert.Equal({"Vencido"}, Titulos(xAlertas))
         Assert.True(xCal.FinalizarEvento(CStr(xAlertas.Tables(0).Rows(0)("id_evento"))))
         Assert.Empty(Titulos(xCal.EventosAlertas("2026-01-10", "12:00")))
+        Assert.Equal(0, Abiertos("bases/zallefen.db"))
     End Sub
 
     <Fact>
@@ -61,6 +63,7 @@ Public Class CCalendarioTests
         Assert.Equal("ewu-PROPIO00000", xIDs(2))
         Assert.All(xIDs, Sub(x) Assert.Matches("^ewu-[0-9A-Z]{10,11}$", x))
         Assert.Equal(3, xIDs.Distinct.Count)
+        Assert.Equal(0, Abiertos("bases/zallefen.db"))
     End Sub
 
     <Fact>

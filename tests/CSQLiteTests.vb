@@ -20,13 +20,13 @@ Public Class CSQLiteTests
         For Each xPaso In xPasos
             Assert.False(xPaso())
         Next
-        ' Only its final UPDATE decides, so a repeat run still succeeds and resets every row.
+        ' A repeat run fails on its first ALTER and keeps each case file's values.
         Assert.True(xDatos.CampoAvanceyAlertaFicha())
         xBase.GrabarEnBase("UPDATE fichas_cab SET avance = 'FINALIZADO'")
-        Assert.True(xDatos.CampoAvanceyAlertaFicha())
+        Assert.False(xDatos.CampoAvanceyAlertaFicha())
 
         Dim xFicha As DataRow = Consulta("usuario", "SELECT fuero, avance, alerta, alerta_m, fecha_mod FROM fichas_cab").Rows(0)
-        Assert.Equal({"OTRO", "EN TRAMITE", "NO", "NO"}, xFicha.ItemArray.Take(4).Select(Function(v) CStr(v)).ToArray)
+        Assert.Equal({"OTRO", "FINALIZADO", "NO", "NO"}, xFicha.ItemArray.Take(4).Select(Function(v) CStr(v)).ToArray)
         Assert.Equal(Now.Date, CDate(xFicha("fecha_mod")))
         Assert.Equal("PERSONA FISICA", Consulta("usuario", "SELECT clasificacion FROM contactos").Rows(0)(0))
         Assert.Equal(0, Consulta("usuario", "SELECT * FROM fichas_int").Rows.Count)

@@ -30,6 +30,7 @@ Public Class CSincroTests
         Dim xCont As CContactos.xContacto = xSincro.DatosdeContacto("c'3")
         Assert.Equal({"c'3", "Eva", "Roca", "Tandil", "7000", "DNI", "22555666", "ACTIVO"}, {xCont.ID_Contacto, xCont.Nombres, xCont.Apellidos, xCont.Ciudad, xCont.CodPostal, xCont.TipoDoc, xCont.NroDoc, xCont.Estado})
         Assert.Null(xSincro.DatosdeContacto("no-existe").ID_Contacto)
+        Assert.Equal(0, Abiertos("temp/sincro.db"))
     End Sub
 
 End Class

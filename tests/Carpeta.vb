@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Data.SQLite
+Imports System.Runtime.InteropServices
 Imports ZallefenDatos
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
@@ -49,6 +50,20 @@ Public Module Carpeta
         File.Move("bases/zallefen.db", "temp/sincro.db")
         File.Move("bases/zallefen.db.aparte", "bases/zallefen.db")
     End Sub
+
+    <DllImport("libc", EntryPoint:="readlink")>
+    Private Function LeerEnlace(ByVal xfRuta As String, ByVal xfDestino() As Byte, ByVal xfLargo As IntPtr) As IntPtr
+    End Function
+
+    ''' <summary>How many files this process holds open on xfArchivo (its links in /proc/self/fd).</summary>
+    Public Function Abiertos(ByVal xfArchivo As String) As Integer
+        Dim xRuta As String = Path.GetFullPath(xfArchivo)
+        Dim xDestino(4095) As Byte
+        Return Directory.GetFiles("/proc/self/fd").Count(Function(f)
+                                                              Dim xLargo As Integer = LeerEnlace(f, xDestino, New IntPtr(xDestino.Length)).ToInt32
+                                                              Return xLargo > 0 AndAlso Text.Encoding.UTF8.GetString(xDestino, 0, xLargo) = xRuta
+                                                          End Function)
+    End Function
 
     ''' <summary>Runs a query on the database that CBase names xfTipo and returns its rows.</summary>
     Public Function Consulta(ByVal xfTipo As String, ByVal xfSql As String) As DataTable

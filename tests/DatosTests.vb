@@ -33,6 +33,7 @@ Public Class DatosTests
         Assert.Null(xSincro.FichasCabDatos("no-existe").Id_fichacab)
         Assert.True(xSincro.EliminarFichaCabs("f-1"))
         Assert.Equal({"f-2"}, Sincro("fichas_cab", "id_fichacab"))
+        Assert.Equal(0, Abiertos("temp/sincro.db"))
     End Sub
 
     <Fact>
@@ -44,6 +45,7 @@ Public Class DatosTests
         Assert.Null(xSincro.FichasDetDatos("d-2").Id_fichadet)
         Assert.True(xSincro.EliminarFichaDets("f-1"))
         Assert.Equal({"d-3"}, Sincro("fichas_det", "id_fichadet"))
+        Assert.Equal(0, Abiertos("temp/sincro.db"))
     End Sub
 
     <Fact>
@@ -54,6 +56,7 @@ Public Class DatosTests
         Assert.Equal({"i-3", "f-2", "ACTOR", "Eva Roca", "-"}, {xInt.Id_fichaint, xInt.ficha_cab, xInt.tipo, xInt.nombre, xInt.observaciones})
         Assert.True(xSincro.EliminarFichaInts("f-1"))
         Assert.Equal({"i-3"}, Sincro("fichas_int", "id_fichaint"))
+        Assert.Equal(0, Abiertos("temp/sincro.db"))
     End Sub
 
     Private Function NuevosModelos() As CModelos
@@ -76,11 +79,13 @@ Public Class DatosTests
         Assert.Equal({"Demanda de alimentos", "Demanda por despido"}, Columna(xModelos.ConvenioparaBusqueda("Demanda", "TODAS LAS CATEGORIAS"), "descripcion"))
         Assert.Equal({"modelos/familia/alimentos.rtf"}, Columna(xModelos.ConvenioparaBusqueda("Dem", "FAMILIA"), "ruta"))
         Assert.Empty(Columna(xModelos.ConvenioparaBusqueda("despido", "TODAS LAS CATEGORIAS"), "descripcion"))
+        Assert.Equal(0, Abiertos("bases/modcct.db"))
     End Sub
 
     <Fact>
     Public Sub CModelos_Categorias_SoloDeModelosOrdenadas()
         Assert.Equal({"CEDULAS", "FAMILIA", "LABORAL", "PENAL"}, Columna(NuevosModelos().Categorias(), "categoria"))
+        Assert.Equal(0, Abiertos("bases/modcct.db"))
     End Sub
 
     Private Function NuevoCalendario() As CCalendario
@@ -104,6 +109,7 @@ Public Class DatosTests
         Assert.Equal({"Vencimiento de plazo"}, Columna(xCal.EventoparaBusqueda("titulo", "plazo", True), "titulo"))
         Assert.Equal({"Audiencia preliminar", "Vencimiento de plazo"}, Columna(xCal.EventoparaBusqueda("descripcion", "", True), "titulo"))
         Assert.Equal({"Audiencia preliminar"}, Columna(xCal.EventoparaBusqueda("descripcion", "O'Bri", True), "titulo"))
+        Assert.Equal(0, Abiertos("bases/zallefen.db"))
     End Sub
 
     <Fact>
@@ -115,6 +121,7 @@ Public Class DatosTests
         Assert.False(xCal.ExisteEvento(xID))
         Assert.Equal({"Audiencia preliminar", "Audiencia anulada"}, Consulta("usuario", "SELECT titulo FROM calendarios ORDER BY _id").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray)
         Assert.True(xCal.EliminarEvento("ewu-NOEXISTE00"))
+        Assert.Equal(0, Abiertos("bases/zallefen.db"))
     End Sub
 
 End Class

@@ -35,6 +35,7 @@ Public Class InicioTests
         Assert.Equal({"Usuario o Contraseña Incorrecto." & vbCrLf & "Verifiquelos y vuelva a intentar."}, Ui.Mensajes)
         Assert.Equal(DialogResult.OK, Ingresar("abogado", "clave123"))
         Assert.Equal({"abogado", "SI"}, Consulta("usuario", "SELECT user, rec FROM rev").Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray)
+        Assert.Equal(0, Abiertos("bases/zallefen.db"))
 
         ' The splash, as the program shows it: its steps run, then it shows FrmPrincipal, which
         ' shows the notice of version 182 over the backdrop.
@@ -82,6 +83,7 @@ Public Class InicioTests
             Assert.Equal(DialogResult.Cancel, Ingresar())
             Assert.Equal(1, Ui.Mensajes.Count)
             Assert.StartsWith("Ha ingresado 5 o mas veces sin conexion", Ui.Mensajes(0))
+            Assert.Equal(0, Abiertos("bases/zallefen.db"))
             ' Without the service, FrmPrincipal shows no version notice.
             Ui.Hacer(Sub()
                          Dim xPrincipal As New FrmPrincipal

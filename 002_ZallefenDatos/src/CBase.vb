@@ -13,16 +13,18 @@ Public Class CBase
     Public Function GrabarEnBase(ByVal strConsulta As String) As Boolean
         Try
             Dim FaConexion As String = "Data Source=bases/zallefen.db;Version=3; Password=DB_PASSWORD_PLACEHOLDER;"
-            Dim cnn As New SQLiteConnection
-            cnn.ConnectionString = FaConexion
-            cnn.Open()
+            Using cnn As New SQLiteConnection
+                cnn.ConnectionString = FaConexion
+                cnn.Open()
 
-            Dim cmd As New SQLiteCommand
-            cmd.CommandText = strConsulta
-            cmd.Connection = cnn
-            cmd.ExecuteNonQuery()
-            cmd.Dispose()
-            cnn.Close()
+                Using cmd As New SQLiteCommand
+                    cmd.CommandText = strConsulta
+                    cmd.Connection = cnn
+                    cmd.ExecuteNonQuery()
+                    cmd.Dispose()
+                End Using
+                cnn.Close()
+            End Using
             Return True
 
         Catch ex As Exception
@@ -38,16 +40,18 @@ Public Class CBase
     Public Function GrabarEnSincro(ByVal strConsulta As String) As Boolean
         Try
             Dim FaConexion As String = "Data Source=temp/sincro.db;Version=3;"
-            Dim cnn As New SQLiteConnection
-            cnn.ConnectionString = FaConexion
-            cnn.Open()
+            Using cnn As New SQLiteConnection
+                cnn.ConnectionString = FaConexion
+                cnn.Open()
 
-            Dim cmd As New SQLiteCommand
-            cmd.CommandText = strConsulta
-            cmd.Connection = cnn
-            cmd.ExecuteNonQuery()
-            cmd.Dispose()
-            cnn.Close()
+                Using cmd As New SQLiteCommand
+                    cmd.CommandText = strConsulta
+                    cmd.Connection = cnn
+                    cmd.ExecuteNonQuery()
+                    cmd.Dispose()
+                End Using
+                cnn.Close()
+            End Using
             Return True
 
         Catch ex As Exception
@@ -69,18 +73,20 @@ Public Class CBase
         Try
             Dim FaConexion As String = "Data Source=temp/sincro.db;Version=3;"
             FaConexion = FaConexion & "Password=DB_PASSWORD_PLACEHOLDER;"
-            Dim cnn As New SQLiteConnection
-            cnn.ConnectionString = FaConexion
-            cnn.Open()
+            Using cnn As New SQLiteConnection
+                cnn.ConnectionString = FaConexion
+                cnn.Open()
 
-            Dim cmd As New SQLiteCommand
-            ' The date is concatenated as text, so its format follows the current culture.
-            cmd.CommandText = "INSERT INTO REV (FECHA) VALUES ('" & Now.Date & "')"
-            cmd.Connection = cnn
-            cnn.ChangePassword("")
-            cmd.ExecuteNonQuery()
-            cmd.Dispose()
-            cnn.Close()
+                Using cmd As New SQLiteCommand
+                    ' The date is concatenated as text, so its format follows the current culture.
+                    cmd.CommandText = "INSERT INTO REV (FECHA) VALUES ('" & Now.Date & "')"
+                    cmd.Connection = cnn
+                    cnn.ChangePassword("")
+                    cmd.ExecuteNonQuery()
+                    cmd.Dispose()
+                End Using
+                cnn.Close()
+            End Using
 
         Catch ex As Exception
             Dim str As String = ex.Message

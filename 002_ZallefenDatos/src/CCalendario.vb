@@ -207,25 +207,27 @@ Public Class CCalendario
             obfoj_datos = New CBase
             strconeccion = obfoj_datos.CadenadeConeccion("usuario")
             Dim consulta As String
-            Dim cnn As New SQLiteConnection(strconeccion)
-            cnn.Open()
+            Using cnn As New SQLiteConnection(strconeccion)
+                cnn.Open()
 
 
-            consulta = "Select id_evento, fecha_desde, fecha_hasta, hora_desde, hora_hasta, titulo, descripcion, ficha_asociada, activar_alerta , estado  From calendarios WHERE estado <> 'ANULADO'"
-            ' An empty xfDato applies no filter, and xfCampo is then ignored.
-            If xfDato <> "" Then
-                If xfIntresico = True Then
-                    ' Only quotes are escaped, so % and _ typed in xfDato still act as LIKE
-                    ' wildcards.
-                    consulta = consulta & " AND ( " & SqlCampo(xfCampo) & " LIKE '%" & SqlTexto(xfDato) & "%' )"
-                Else
-                    consulta = consulta & " AND (  " & SqlCampo(xfCampo) & "   LIKE '" & SqlTexto(xfDato) & "%' )"
+                consulta = "Select id_evento, fecha_desde, fecha_hasta, hora_desde, hora_hasta, titulo, descripcion, ficha_asociada, activar_alerta , estado  From calendarios WHERE estado <> 'ANULADO'"
+                ' An empty xfDato applies no filter, and xfCampo is then ignored.
+                If xfDato <> "" Then
+                    If xfIntresico = True Then
+                        ' Only quotes are escaped, so % and _ typed in xfDato still act as LIKE
+                        ' wildcards.
+                        consulta = consulta & " AND ( " & SqlCampo(xfCampo) & " LIKE '%" & SqlTexto(xfDato) & "%' )"
+                    Else
+                        consulta = consulta & " AND (  " & SqlCampo(xfCampo) & "   LIKE '" & SqlTexto(xfDato) & "%' )"
+                    End If
                 End If
-            End If
 
-            consulta = consulta & " ORDER BY fecha_desde, hora_desde ASC"
-            Dim da As New SQLiteDataAdapter(consulta, cnn)
-            da.Fill(MiDataSet, "Calendarios")
+                consulta = consulta & " ORDER BY fecha_desde, hora_desde ASC"
+                Using da As New SQLiteDataAdapter(consulta, cnn)
+                    da.Fill(MiDataSet, "Calendarios")
+                End Using
+            End Using
 
             Return MiDataSet
 
@@ -251,12 +253,14 @@ Public Class CCalendario
             Dim strconeccion As String
             strconeccion = obfoj_datos.CadenadeConeccion("usuario")
             Dim consulta As String
-            Dim cnn As New SQLiteConnection(strconeccion)
-            cnn.Open()
+            Using cnn As New SQLiteConnection(strconeccion)
+                cnn.Open()
 
-            consulta = "Select id_evento, fecha_desde, fecha_hasta, hora_desde, hora_hasta, titulo, descripcion, ficha_asociada, activar_alerta , estado  From calendarios WHERE id_evento = '" & SqlTexto(xfID) & "'"
-            Dim da As New SQLiteDataAdapter(consulta, cnn)
-            da.Fill(MiDataSet, "Calendario")
+                consulta = "Select id_evento, fecha_desde, fecha_hasta, hora_desde, hora_hasta, titulo, descripcion, ficha_asociada, activar_alerta , estado  From calendarios WHERE id_evento = '" & SqlTexto(xfID) & "'"
+                Using da As New SQLiteDataAdapter(consulta, cnn)
+                    da.Fill(MiDataSet, "Calendario")
+                End Using
+            End Using
             If MiDataSet.Tables.Count > 0 Then
                 If MiDataSet.Tables(0).Rows.Count > 0 Then
                     ' Each Item is converted to String. If a conversion fails, Catch returns the
@@ -300,12 +304,14 @@ Public Class CCalendario
             Dim strconeccion As String
             strconeccion = obfoj_datos.CadenadeConeccion("usuario")
             Dim consulta As String
-            Dim cnn As New SQLiteConnection(strconeccion)
-            cnn.Open()
+            Using cnn As New SQLiteConnection(strconeccion)
+                cnn.Open()
 
-            consulta = "Select * From calendarios WHERE id_evento = '" & SqlTexto(xfID) & "' "
-            Dim da As New SQLiteDataAdapter(consulta, cnn)
-            da.Fill(MiDataSet, "Eventos")
+                consulta = "Select * From calendarios WHERE id_evento = '" & SqlTexto(xfID) & "' "
+                Using da As New SQLiteDataAdapter(consulta, cnn)
+                    da.Fill(MiDataSet, "Eventos")
+                End Using
+            End Using
             If MiDataSet.Tables.Count > 0 Then
                 If MiDataSet.Tables(0).Rows.Count > 0 Then
                     Return True
@@ -332,14 +338,16 @@ Public Class CCalendario
             Dim strconeccion As String
             strconeccion = obfoj_datos.CadenadeConeccion("usuario")
             Dim consulta As String
-            Dim cnn As New SQLiteConnection(strconeccion)
-            cnn.Open()
+            Using cnn As New SQLiteConnection(strconeccion)
+                cnn.Open()
 
-            ' Includes every followed event whose end date is at or before xfFecha, so overdue
-            ' events stay listed until finished.
-            consulta = "select * from calendarios where fecha_hasta <= '" & SqlTexto(xfFecha) & "'  and activar_alerta = 1 AND estado = 'EN SEGUIMIENTO' ORDER BY fecha_hasta ASC"
-            Dim da As New SQLiteDataAdapter(consulta, cnn)
-            da.Fill(MiDataSet, "Calendarios")
+                ' Includes every followed event whose end date is at or before xfFecha, so overdue
+                ' events stay listed until finished.
+                consulta = "select * from calendarios where fecha_hasta <= '" & SqlTexto(xfFecha) & "'  and activar_alerta = 1 AND estado = 'EN SEGUIMIENTO' ORDER BY fecha_hasta ASC"
+                Using da As New SQLiteDataAdapter(consulta, cnn)
+                    da.Fill(MiDataSet, "Calendarios")
+                End Using
+            End Using
 
             Return MiDataSet
 
@@ -393,12 +401,14 @@ Public Class CCalendario
             strconeccion = obfoj_datos.CadenadeConeccion("usuario")
 
             Dim consulta As String
-            Dim cnn As New SQLiteConnection(strconeccion)
-            cnn.Open()
+            Using cnn As New SQLiteConnection(strconeccion)
+                cnn.Open()
 
-            consulta = "select _id from calendarios WHERE id_evento is null OR id_evento = ''"
-            Dim da As New SQLiteDataAdapter(consulta, cnn)
-            da.Fill(MiDataSet, "Eventos")
+                consulta = "select _id from calendarios WHERE id_evento is null OR id_evento = ''"
+                Using da As New SQLiteDataAdapter(consulta, cnn)
+                    da.Fill(MiDataSet, "Eventos")
+                End Using
+            End Using
             If MiDataSet.Tables.Count > 0 Then
                 If MiDataSet.Tables(0).Rows.Count > 0 Then
                     For cantidad = 0 To MiDataSet.Tables(0).Rows.Count - 1
@@ -410,7 +420,7 @@ Public Class CCalendario
 
                         ' Each UPDATE runs before the next code is drawn, so ExisteEvento also
                         ' sees codes given earlier in this batch.
-                        obfoj_datos.GrabarEnBase("UPDATE calendarios SET id_evento = '" & xfCodigo & "' WHERE _id = " & xfID & "")
+                        If obfoj_datos.GrabarEnBase("UPDATE calendarios SET id_evento = '" & xfCodigo & "' WHERE _id = " & xfID & "") = False Then Return False
                         xfCodigo = ""
                         ' Resetting the flag makes the loop draw a fresh code for the next row.
                         idEnBlanco = True

@@ -64,12 +64,14 @@ Public Class CLogin
         Try
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("usuario")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
-            Dim mSQL As String
-            mSQL = "Select * From rev WHERE user = 'zallefen'"
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.Fill(dsDatos, "user")
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
+                Dim mSQL As String
+                mSQL = "Select * From rev WHERE user = 'zallefen'"
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.Fill(dsDatos, "user")
+                End Using
+            End Using
             If dsDatos.Tables.Count > 0 Then
                 If dsDatos.Tables(0).Rows.Count > 0 Then
                     Return True
@@ -94,12 +96,14 @@ Public Class CLogin
         Try
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("usuario")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
-            Dim mSQL As String
-            mSQL = "Select * From rev "
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.Fill(dsDatos, "user")
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
+                Dim mSQL As String
+                mSQL = "Select * From rev "
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.Fill(dsDatos, "user")
+                End Using
+            End Using
             If dsDatos.Tables.Count > 0 Then
                 If dsDatos.Tables(0).Rows.Count > 0 Then
                     Return dsDatos.Tables(0).Rows(0)("tgen").ToString
@@ -123,12 +127,14 @@ Public Class CLogin
         Try
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("usuario")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
-            Dim mSQL As String
-            mSQL = "Select * From rev "
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.Fill(dsDatos, "user")
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
+                Dim mSQL As String
+                mSQL = "Select * From rev "
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.Fill(dsDatos, "user")
+                End Using
+            End Using
             If dsDatos.Tables.Count > 0 Then
                 If dsDatos.Tables(0).Rows.Count > 0 Then
                     Return dsDatos.Tables(0).Rows(0)("user").ToString
@@ -150,12 +156,14 @@ Public Class CLogin
         Try
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("usuario")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
-            Dim mSQL As String
-            mSQL = "Select * From rev "
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.Fill(dsDatos, "user")
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
+                Dim mSQL As String
+                mSQL = "Select * From rev "
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.Fill(dsDatos, "user")
+                End Using
+            End Using
             If dsDatos.Tables.Count > 0 Then
                 If dsDatos.Tables(0).Rows.Count > 0 Then
                     Return DeEncryp(dsDatos.Tables(0).Rows(0)("pass").ToString, "")
@@ -200,12 +208,14 @@ Public Class CLogin
         Try
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("usuario")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
-            Dim mSQL As String
-            mSQL = "Select rec From rev "
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.Fill(dsDatos, "user")
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
+                Dim mSQL As String
+                mSQL = "Select rec From rev "
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.Fill(dsDatos, "user")
+                End Using
+            End Using
             If dsDatos.Tables.Count > 0 Then
                 If dsDatos.Tables(0).Rows.Count > 0 Then
                     If dsDatos.Tables(0).Rows(0)("rec").ToString <> "SI" Then
@@ -233,12 +243,14 @@ Public Class CLogin
         Try
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("usuario")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
-            Dim mSQL As String
-            mSQL = "Select * From rev WHERE rowid = 1"
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.Fill(dsDatos, "user")
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
+                Dim mSQL As String
+                mSQL = "Select * From rev WHERE rowid = 1"
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.Fill(dsDatos, "user")
+                End Using
+            End Using
             If dsDatos.Tables.Count > 0 Then
                 If dsDatos.Tables(0).Rows.Count > 0 Then
                     If dsDatos.Tables(0).Rows(0)("usos") < 5 Then
@@ -322,13 +334,15 @@ Public Class CLogin
         Try
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("usuario")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
-            Dim mSQL As String
-            mSQL = "Select * From rev WHERE user = @user"
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.SelectCommand.Parameters.AddWithValue("@user", xfUser)
-            adContactos.Fill(dsDatos, "user")
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
+                Dim mSQL As String
+                mSQL = "Select * From rev WHERE user = @user"
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.SelectCommand.Parameters.AddWithValue("@user", xfUser)
+                    adContactos.Fill(dsDatos, "user")
+                End Using
+            End Using
             If dsDatos.Tables.Count > 0 Then
                 If dsDatos.Tables(0).Rows.Count > 0 Then
                     Return True
@@ -338,6 +352,7 @@ Public Class CLogin
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
             Return False
         Finally
             dsDatos = Nothing
@@ -350,16 +365,18 @@ Public Class CLogin
         Try
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("usuario")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
-            Dim mSQL As String
-            Dim sPass As String
-            sPass = Encryp(xfPass, "")
-            mSQL = "Select * From rev WHERE user = @user AND pass = @pass "
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.SelectCommand.Parameters.AddWithValue("@user", xfUser)
-            adContactos.SelectCommand.Parameters.AddWithValue("@pass", sPass)
-            adContactos.Fill(dsDatos, "login")
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
+                Dim mSQL As String
+                Dim sPass As String
+                sPass = Encryp(xfPass, "")
+                mSQL = "Select * From rev WHERE user = @user AND pass = @pass "
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.SelectCommand.Parameters.AddWithValue("@user", xfUser)
+                    adContactos.SelectCommand.Parameters.AddWithValue("@pass", sPass)
+                    adContactos.Fill(dsDatos, "login")
+                End Using
+            End Using
             If dsDatos.Tables.Count > 0 Then
                 If dsDatos.Tables(0).Rows.Count > 0 Then
                     Return True

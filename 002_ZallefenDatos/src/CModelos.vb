@@ -56,28 +56,30 @@ Public Class CModelos
             Dim xCadenaConeccion As String
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("modcct")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
 
-            Dim mSQL As String
-            mSQL = "Select descripcion, ubicacion, ruta  From documentos WHERE tipo = 'Modelos' "
+                Dim mSQL As String
+                mSQL = "Select descripcion, ubicacion, ruta  From documentos WHERE tipo = 'Modelos' "
 
-            If xfCategoria <> "TODAS LAS CATEGORIAS" Then
-                mSQL = mSQL & "AND categoria = @categoria "
-            End If
-            If xfDato <> "" Then
-                mSQL = mSQL & " AND (descripcion like @dato)"
-            End If
-            mSQL = mSQL & " ORDER BY descripcion ASC"
+                If xfCategoria <> "TODAS LAS CATEGORIAS" Then
+                    mSQL = mSQL & "AND categoria = @categoria "
+                End If
+                If xfDato <> "" Then
+                    mSQL = mSQL & " AND (descripcion like @dato)"
+                End If
+                mSQL = mSQL & " ORDER BY descripcion ASC"
 
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            If xfCategoria <> "TODAS LAS CATEGORIAS" Then
-                adContactos.SelectCommand.Parameters.AddWithValue("@categoria", xfCategoria)
-            End If
-            If xfDato <> "" Then
-                adContactos.SelectCommand.Parameters.AddWithValue("@dato", xfDato & "%")
-            End If
-            adContactos.Fill(dsDatos, "Modelos")
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    If xfCategoria <> "TODAS LAS CATEGORIAS" Then
+                        adContactos.SelectCommand.Parameters.AddWithValue("@categoria", xfCategoria)
+                    End If
+                    If xfDato <> "" Then
+                        adContactos.SelectCommand.Parameters.AddWithValue("@dato", xfDato & "%")
+                    End If
+                    adContactos.Fill(dsDatos, "Modelos")
+                End Using
+            End Using
             Return dsDatos
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -94,15 +96,17 @@ Public Class CModelos
             Dim xCadenaConeccion As String
             Dim objBase As New CBase
             xCadenaConeccion = objBase.CadenadeConeccion("modcct")
-            Dim bdConex As New SQLiteConnection(xCadenaConeccion)
-            bdConex.Open()
+            Using bdConex As New SQLiteConnection(xCadenaConeccion)
+                bdConex.Open()
 
-            Dim mSQL As String
-            mSQL = "Select categoria From documentos WHERE tipo = 'Modelos'"
+                Dim mSQL As String
+                mSQL = "Select categoria From documentos WHERE tipo = 'Modelos'"
 
-            mSQL = mSQL & " GROUP BY categoria ORDER BY categoria ASC"
-            Dim adContactos As New SQLiteDataAdapter(mSQL, bdConex)
-            adContactos.Fill(dsDatos, "Categorias")
+                mSQL = mSQL & " GROUP BY categoria ORDER BY categoria ASC"
+                Using adContactos As New SQLiteDataAdapter(mSQL, bdConex)
+                    adContactos.Fill(dsDatos, "Categorias")
+                End Using
+            End Using
             Return dsDatos
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -79,8 +79,8 @@ Public Class CSQLite
     End Function
 
     ''' <summary>
-    ''' A failed ALTER does not stop this method. Only the final UPDATE decides the result, because
-    ''' its Return replaces any False set earlier.
+    ''' A failed ALTER, as on a database that already has the columns, ends this method with False
+    ''' before the UPDATE, so the values of existing case files are kept.
     ''' </summary>
     Public Function CampoAvanceyAlertaFicha() As Boolean
         Try
@@ -92,21 +92,20 @@ Public Class CSQLite
                 xBase = New CBase
                 xSQL = "ALTER TABLE FICHAS_CAB ADD COLUMN avance TEXT"
                 If (xBase.GrabarEnBase(xSQL)) = False Then
-                    CampoAvanceyAlertaFicha = False
+                    Return False
                 End If
 
                 xSQL = "ALTER TABLE FICHAS_CAB ADD COLUMN alerta TEXT"
                 If (xBase.GrabarEnBase(xSQL)) = False Then
-                    CampoAvanceyAlertaFicha = False
+                    Return False
                 End If
 
                 xSQL = "ALTER TABLE FICHAS_CAB ADD COLUMN alerta_m TEXT "
                 If (xBase.GrabarEnBase(xSQL)) = False Then
-                    CampoAvanceyAlertaFicha = False
+                    Return False
                 End If
 
-                ' This runs even when some of the columns already existed, and it resets every row
-                ' to 'EN TRAMITE' and 'NO'.
+                ' Runs only once the three columns are new, so every row starts 'EN TRAMITE' and 'NO'.
                 xSQL = "UPDATE FICHAS_CAB SET avance = 'EN TRAMITE', alerta = 'NO', alerta_m = 'NO'"
                 If (xBase.GrabarEnBase(xSQL)) Then
                     Return True

@@ -168,14 +168,17 @@ Public Class CSincro
             Dim xBase As CBase = New CBase
             xCadena = xBase.CadenadeConeccion("sincro")
 
-            Dim xConex As New SQLiteConnection(xCadena)
-            xConex.Open()
+            Using xConex As New SQLiteConnection(xCadena)
+                xConex.Open()
 
-            ' In SQLite, || yields NULL when either apellidos or nombres is NULL. Otherwise 'A'
-            ' and 'B' give 'A, B'.
-            Dim xSql As String = "Select id_contacto, apellidos || ', ' ||  nombres as Nombres From contactos WHERE estado = 'ACTIVO'"
-            xDA = New SQLiteDataAdapter(xSql, xConex)
-            xDA.Fill(xDs, "Contactos")
+                ' In SQLite, || yields NULL when either apellidos or nombres is NULL. Otherwise 'A'
+                ' and 'B' give 'A, B'.
+                Dim xSql As String = "Select id_contacto, apellidos || ', ' ||  nombres as Nombres From contactos WHERE estado = 'ACTIVO'"
+                xDA = New SQLiteDataAdapter(xSql, xConex)
+                Using xDA
+                    xDA.Fill(xDs, "Contactos")
+                End Using
+            End Using
 
             Return xDs
 
@@ -198,13 +201,16 @@ Public Class CSincro
             Dim xBase As CBase = New CBase
             xCadena = xBase.CadenadeConeccion("sincro")
 
-            Dim xConex As New SQLiteConnection(xCadena)
-            xConex.Open()
+            Using xConex As New SQLiteConnection(xCadena)
+                xConex.Open()
 
-            ' Rows whose estado is NULL never equal 'ACTIVO' and are left out.
-            Dim xSql As String = "Select id_fichacab, caratula From Fichas_cab WHERE estado = 'ACTIVO' "
-            xDA = New SQLiteDataAdapter(xSql, xConex)
-            xDA.Fill(xDs, "Fichas")
+                ' Rows whose estado is NULL never equal 'ACTIVO' and are left out.
+                Dim xSql As String = "Select id_fichacab, caratula From Fichas_cab WHERE estado = 'ACTIVO' "
+                xDA = New SQLiteDataAdapter(xSql, xConex)
+                Using xDA
+                    xDA.Fill(xDs, "Fichas")
+                End Using
+            End Using
 
             Return xDs
 
@@ -232,14 +238,17 @@ Public Class CSincro
             Dim xBase As CBase = New CBase
             xCadena = xBase.CadenadeConeccion("sincro")
 
-            Dim xConex As New SQLiteConnection(xCadena)
-            xConex.Open()
+            Using xConex As New SQLiteConnection(xCadena)
+                xConex.Open()
 
-            Dim xSql As String = "Select id_contacto, apellidos, nombres, telefono1, telefono2, email, " _
-                & "direccion, ciudad, cod_postal, provincia, nro_doc, tipo_doc, estado, clasificacion  From contactos WHERE id_contacto = @id"
-            xDA = New SQLiteDataAdapter(xSql, xConex)
-            xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
-            xDA.Fill(xDs, "Contactos")
+                Dim xSql As String = "Select id_contacto, apellidos, nombres, telefono1, telefono2, email, " _
+                    & "direccion, ciudad, cod_postal, provincia, nro_doc, tipo_doc, estado, clasificacion  From contactos WHERE id_contacto = @id"
+                xDA = New SQLiteDataAdapter(xSql, xConex)
+                Using xDA
+                    xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
+                    xDA.Fill(xDs, "Contactos")
+                End Using
+            End Using
 
             ' Only the first row is read, so a duplicate id_contacto is ignored.
             If (xDs.Tables.Count > 0) Then
@@ -289,16 +298,19 @@ Public Class CSincro
             Dim xBase As CBase = New CBase
             xCadena = xBase.CadenadeConeccion("sincro")
 
-            Dim xConex As New SQLiteConnection(xCadena)
-            xConex.Open()
+            Using xConex As New SQLiteConnection(xCadena)
+                xConex.Open()
 
-            Dim xSql As String = "select id_fichacab, anio, juzgado, materia, expediente, pri_instancia, seg_instancia, ter_instancia, fecha_inicio, " _
-            & "caratula, contacto, estado, caratula_actor, caratula_demandado, caratula_proceso, fuero, avance, alerta, alerta_m, fecha_mod " _
-            & "from fichas_cab WHERE id_fichacab = @id"
+                Dim xSql As String = "select id_fichacab, anio, juzgado, materia, expediente, pri_instancia, seg_instancia, ter_instancia, fecha_inicio, " _
+                & "caratula, contacto, estado, caratula_actor, caratula_demandado, caratula_proceso, fuero, avance, alerta, alerta_m, fecha_mod " _
+                & "from fichas_cab WHERE id_fichacab = @id"
 
-            xDA = New SQLiteDataAdapter(xSql, xConex)
-            xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
-            xDA.Fill(xDs, "Fichas_Cab")
+                xDA = New SQLiteDataAdapter(xSql, xConex)
+                Using xDA
+                    xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
+                    xDA.Fill(xDs, "Fichas_Cab")
+                End Using
+            End Using
 
             If (xDs.Tables.Count > 0) Then
                 If (xDs.Tables.Item(0).Rows.Count > 0) Then
@@ -347,15 +359,18 @@ Public Class CSincro
             Dim xBase As CBase = New CBase
             xCadena = xBase.CadenadeConeccion("sincro")
 
-            Dim xConex As New SQLiteConnection(xCadena)
-            xConex.Open()
+            Using xConex As New SQLiteConnection(xCadena)
+                xConex.Open()
 
-            ' The estado <> 'ELIMINADO' test also drops rows whose estado is NULL, since a
-            ' comparison with NULL is never true.
-            Dim xSql As String = "select tipo, descripcion, estado, fecha, url, id_fichadet, ficha_cab from fichas_det WHERE id_fichadet = @id AND estado <> 'ELIMINADO'"
-            xDA = New SQLiteDataAdapter(xSql, xConex)
-            xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
-            xDA.Fill(xDs, "Fichas_Det")
+                ' The estado <> 'ELIMINADO' test also drops rows whose estado is NULL, since a
+                ' comparison with NULL is never true.
+                Dim xSql As String = "select tipo, descripcion, estado, fecha, url, id_fichadet, ficha_cab from fichas_det WHERE id_fichadet = @id AND estado <> 'ELIMINADO'"
+                xDA = New SQLiteDataAdapter(xSql, xConex)
+                Using xDA
+                    xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
+                    xDA.Fill(xDs, "Fichas_Det")
+                End Using
+            End Using
 
             If (xDs.Tables.Count > 0) Then
                 If (xDs.Tables.Item(0).Rows.Count > 0) Then
@@ -395,13 +410,16 @@ Public Class CSincro
             Dim xBase As CBase = New CBase
             xCadena = xBase.CadenadeConeccion("sincro")
 
-            Dim xConex As New SQLiteConnection(xCadena)
-            xConex.Open()
+            Using xConex As New SQLiteConnection(xCadena)
+                xConex.Open()
 
-            Dim xSql As String = "select tipo, descripcion, estado, fecha, url, id_fichadet from fichas_det WHERE ficha_cab = @id AND estado <> 'ELIMINADO'"
-            xDA = New SQLiteDataAdapter(xSql, xConex)
-            xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
-            xDA.Fill(xDs, "Fichas_Det")
+                Dim xSql As String = "select tipo, descripcion, estado, fecha, url, id_fichadet from fichas_det WHERE ficha_cab = @id AND estado <> 'ELIMINADO'"
+                xDA = New SQLiteDataAdapter(xSql, xConex)
+                Using xDA
+                    xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
+                    xDA.Fill(xDs, "Fichas_Det")
+                End Using
+            End Using
 
             Return xDs
 
@@ -428,13 +446,16 @@ Public Class CSincro
             Dim xBase As CBase = New CBase
             xCadena = xBase.CadenadeConeccion("sincro")
 
-            Dim xConex As New SQLiteConnection(xCadena)
-            xConex.Open()
+            Using xConex As New SQLiteConnection(xCadena)
+                xConex.Open()
 
-            Dim xSql As String = "select clasificacion, contacto, observaciones, id_fichaint, id_fichacab from fichas_int WHERE id_fichaint = @id"
-            xDA = New SQLiteDataAdapter(xSql, xConex)
-            xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
-            xDA.Fill(xDs, "Fichas_Int")
+                Dim xSql As String = "select clasificacion, contacto, observaciones, id_fichaint, id_fichacab from fichas_int WHERE id_fichaint = @id"
+                xDA = New SQLiteDataAdapter(xSql, xConex)
+                Using xDA
+                    xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
+                    xDA.Fill(xDs, "Fichas_Int")
+                End Using
+            End Using
 
             If (xDs.Tables.Count > 0) Then
                 If (xDs.Tables.Item(0).Rows.Count > 0) Then
@@ -467,15 +488,18 @@ Public Class CSincro
             Dim xBase As CBase = New CBase
             xCadena = xBase.CadenadeConeccion("sincro")
 
-            Dim xConex As New SQLiteConnection(xCadena)
-            xConex.Open()
+            Using xConex As New SQLiteConnection(xCadena)
+                xConex.Open()
 
-            ' Since _id is AUTOINCREMENT, ordering by it returns participants in the order they
-            ' were inserted.
-            Dim xSql As String = "select clasificacion, contacto, observaciones, id_fichaint from fichas_int WHERE id_fichacab = @id ORDER BY _id ASC"
-            xDA = New SQLiteDataAdapter(xSql, xConex)
-            xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
-            xDA.Fill(xDs, "Fichas_Int")
+                ' Since _id is AUTOINCREMENT, ordering by it returns participants in the order they
+                ' were inserted.
+                Dim xSql As String = "select clasificacion, contacto, observaciones, id_fichaint from fichas_int WHERE id_fichacab = @id ORDER BY _id ASC"
+                xDA = New SQLiteDataAdapter(xSql, xConex)
+                Using xDA
+                    xDA.SelectCommand.Parameters.AddWithValue("@id", If(xfID, ""))
+                    xDA.Fill(xDs, "Fichas_Int")
+                End Using
+            End Using
 
             Return xDs
 
