@@ -130,6 +130,20 @@ Public Class ContactosListaTests
         Ui.Hacer(Sub() xLista.Close())
     End Sub
 
+    ''' <summary>Button1 warns, then Mono's open-file window takes the file's name.</summary>
+    Private Sub Elegir(ByVal xfImportar As FrmContactos_Importar, ByVal xfArchivo As String)
+        Ui.Lanzar(Sub() xfImportar.Button1.PerformClick())
+        Dim xDialogo As Form = Nothing
+        Ui.Esperar(Function()
+                       xDialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
+                       Return xDialogo IsNot Nothing
+                   End Function)
+        Ui.Hacer(Sub()
+                     Todos(xDialogo).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.GetFullPath(xfArchivo)
+                     Todos(xDialogo).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub Importar_PideLosCamposObligatoriosEImportaElArchivo()
         Nueva()
@@ -140,17 +154,11 @@ Public Class ContactosListaTests
         Dim xImportar As FrmContactos_Importar = Ui.Ventana(Of FrmContactos_Importar)()
         Ui.Mensajes.Clear()
 
-        ' Button1 warns, then Mono's open-file window takes the file's name.
-        Ui.Lanzar(Sub() xImportar.Button1.PerformClick())
-        Dim xDialogo As Form = Nothing
-        Ui.Esperar(Function()
-                       xDialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
-                       Return xDialogo IsNot Nothing
-                   End Function)
-        Ui.Hacer(Sub()
-                     Todos(xDialogo).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.GetFullPath("agenda.csv")
-                     Todos(xDialogo).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                 End Sub)
+        ' An empty file is refused with its message.
+        File.WriteAllText("vacio.csv", "")
+        Elegir(xImportar, "vacio.csv")
+        Ui.Esperar(Function() Ui.Mensajes.Contains("El archivo esta vacio."))
+        Elegir(xImportar, "agenda.csv")
         Ui.Esperar(Function() xImportar.Button2.Enabled)
         Assert.Equal("Cantidad de Columnas : 5|Cantidad de Registros a Importar : 2", Ui.Hacer(Function() xImportar.LblColumnas.Text & "|" & xImportar.LblCantReg.Text))
 
@@ -165,8 +173,8 @@ Public Class ContactosListaTests
                      xImportar.Button2.PerformClick()
                  End Sub)
         Ui.Terminar()
-        Assert.Equal({"Advertencia : Recuerde que el archivo que desee importar debera estar separado por comas.",
-                      "Debe Configurar el Campo Nombre.", "Debe Configurar el Campo Apellido.", "Debe Configurar al menos un campo telefonico.",
+        Assert.Equal({"Advertencia : Recuerde que el archivo que desee importar debera estar separado por comas.", "El archivo esta vacio.",
+                      "Advertencia : Recuerde que el archivo que desee importar debera estar separado por comas.", "Debe Configurar el Campo Nombre.", "Debe Configurar el Campo Apellido.", "Debe Configurar al menos un campo telefonico.",
                       "Debe Configurar el Campo E-mail.", "Se han importado los Contactos desde el Archivo."}, Ui.Mensajes)
 
         ' The list shows them; unmapped fields take their defaults, an empty one "-".

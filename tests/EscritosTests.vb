@@ -185,6 +185,7 @@ Public Class VersionNuevaTests
         Dim xPrincipal As FrmPrincipal = Ui.Hacer(Function() New FrmPrincipal)
         Ui.Hacer(Sub() xPrincipal.Show())
         Dim xAviso As FrmVersionNueva = Ui.Ventana(Of FrmVersionNueva)()
+        Assert.True(Ui.Hacer(Function() xAviso.ImportarDatos()))
         Ui.Hacer(Sub()
                      Dim xClic = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                      xClic.Invoke(xAviso.PictureBox1, {EventArgs.Empty})

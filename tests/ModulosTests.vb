@@ -117,14 +117,18 @@ Public Class ModulosTests
                      Finally
                          Threading.Thread.CurrentThread.CurrentCulture = xCultura
                      End Try
-                     ' An entry that is not a number leaves the last result, without a message.
-                     Dim xAnterior As String = xCalc.TextResult.Text
+                     ' An entry that is not a number clears the last result and says so, in each calculation.
                      xCalc.TxtMendez1.Text = "10000" : xCalc.TxtMendez2.Text = "" : xCalc.TxtMendez3.Text = "50"
-                     xCalc.CalcularMendez()
-                     Assert.Equal(xAnterior, xCalc.TextResult.Text)
+                     xCalc.TxtLRT1.Text = "" : xCalc.TxtDespidos3.Text = "cien mil"
+                     For Each xCalcular As Action In {New Action(AddressOf xCalc.CalcularMendez), New Action(AddressOf xCalc.CalcularLRT), New Action(AddressOf xCalc.CalcularDespido)}
+                         xCalc.TextResult.Text = "Resultado anterior"
+                         xCalcular()
+                         Assert.Equal("", xCalc.TextResult.Text)
+                     Next
                      xCalc.Dispose()
                  End Sub)
-        Assert.Empty(Ui.Mensajes)
+        Assert.Equal(3, Ui.Mensajes.Count)
+        Assert.All(Ui.Mensajes, Sub(m) Assert.StartsWith("Verifique los datos ingresados.", m))
     End Sub
 
     <Fact>

@@ -92,6 +92,8 @@ Public Class FrmCalculos
 
         pvw.WindowState = FormWindowState.Maximized
         pvw.ShowDialog()
+        pvw.Document.Dispose()
+        pvw.Dispose()
     End Sub
 
 
@@ -116,8 +118,7 @@ Public Class FrmCalculos
     End Sub
 
     Public Sub CalcularMendez()
-        ' Any entry that fails to convert ends the calculation with no message and leaves the
-        ' previous result shown.
+        ' Any entry that fails to convert ends the calculation with a message and clears the result.
         Try
         Dim Actual, CapitalResult1, CapitalResult2, Porcentaje, Remuneracion As Double
         Dim ProporcionSalario As Double
@@ -168,7 +169,7 @@ Public Class FrmCalculos
         ' The 60/age factor (1.5 at age 40) scales the annual salary. With the inputs above, C =
         ' 130000 x 1.5 x 0.746585 / 0.04 x 0.5 = about 1819800.
         CapitalResult2 = Remuneracion * ProporcionSalario * (1 - Vn2) * 1 / i1 * Porcentaje
-        Result1 = Result1 & "C = " & Remuneracion & " x (1 - " & Vn2 & ") x 1 / " & i1 & " x " & Porcentaje & vbCrLf
+        Result1 = Result1 & "C = " & Remuneracion & " x " & ProporcionSalario & " x (1 - " & Vn2 & ") x 1 / " & i1 & " x " & Porcentaje & vbCrLf
 
         Result1 = Result1 & "C = " & CapitalResult2 & vbCrLf & vbCrLf
 
@@ -177,7 +178,8 @@ Public Class FrmCalculos
         Result1 = Result1 & "Calculo Generado por Motor de Calculo de Zallefen®"
         Me.TextResult.Text = Result1
         Catch ex As Exception
-
+            Me.TextResult.Text = ""
+            MsgBox("Verifique los datos ingresados." & vbCrLf & "(Detalle: " & ex.Message & ")", MsgBoxStyle.Exclamation, "Zallefen")
         End Try
     End Sub
 
@@ -228,7 +230,8 @@ Public Class FrmCalculos
         Me.TextResult.Text = Result1
 
         Catch ex As Exception
-
+            Me.TextResult.Text = ""
+            MsgBox("Verifique los datos ingresados." & vbCrLf & "(Detalle: " & ex.Message & ")", MsgBoxStyle.Exclamation, "Zallefen")
         End Try
     End Sub
 
@@ -330,7 +333,8 @@ Public Class FrmCalculos
         Result1 = Result1 & "Calculo Generado por Motor de Calculo de Zallefen®"
         Me.TextResult.Text = Result1
             Catch ex As Exception
-
+                Me.TextResult.Text = ""
+                MsgBox("Verifique los datos ingresados." & vbCrLf & "(Detalle: " & ex.Message & ")", MsgBoxStyle.Exclamation, "Zallefen")
             End Try
     End Sub
 

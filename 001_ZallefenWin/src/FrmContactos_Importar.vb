@@ -18,6 +18,12 @@ Public Class FrmContactos_Importar
             LblArchivo.Text = OpenFileDialog1.FileName
             Dim srReader As StreamReader = File.OpenText(OpenFileDialog1.FileName)
             TxtContenido.Text = srReader.ReadToEnd
+            srReader.Close()
+            ' An empty file has no first line to take the columns from.
+            If TxtContenido.Lines.Length = 0 Then
+                MsgBox("El archivo esta vacio.", MsgBoxStyle.Critical, "Zallefen")
+                Exit Sub
+            End If
 
             'Obtenemos la cantidad de columnas a importar 
             xCantCols = ObtenerCantColumnas()

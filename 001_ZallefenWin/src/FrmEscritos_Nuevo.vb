@@ -315,7 +315,8 @@ Partial Public Class FrmEscritos_Nuevo
 
         Catch ex As Exception
             MsgBox("Error : " & ex.Message, MsgBoxStyle.Exclamation, "Zallefen")
-            RichEditControl2.Dispose()
+            ' The print copy is emptied, not disposed: the next print builds it again.
+            RichEditControl2.Document.Delete(RichEditControl2.Document.Range)
         End Try
 
     End Sub

@@ -47,13 +47,14 @@ Public Class FrmVersionNueva
             Else
 
             End If
-            Dim myWebClient As WebClient
-            myWebClient = New WebClient()
-            myWebClient.DownloadFile(New Uri("http://www.vendor.example/mobile/novedades/folleto.jpg"), Application.StartupPath & "/temp/folleto.jpg")
-            myWebClient.Dispose()
+            Using myWebClient As New WebClient()
+                myWebClient.DownloadFile(New Uri("http://www.vendor.example/mobile/novedades/folleto.jpg"), Application.StartupPath & "/temp/folleto.jpg")
+            End Using
+            Return True
 
         Catch ex As System.Exception
             Application.DoEvents()
+            Return False
         End Try
     End Function
 End Class
