@@ -4,9 +4,9 @@ Imports Xunit
 Imports ZallefenDatos
 
 ''' <summary>
-''' DalroTor's update from its FrmPrincipal against the stand-in site. DalroTor downloads into the
-''' current directory and extracts into Application.StartupPath (tests/bin), so that is the working
-''' folder here. No form is allowed to close: its FormClosing ends the process (the tests answer No).
+''' DalroTor's update from its FrmPrincipal against the stand-in site. DalroTor downloads and extracts
+''' into Application.StartupPath (tests/bin), and the legislation is read from there, so that is the
+''' working folder here. No form is allowed to close: its FormClosing ends the process (the tests answer No).
 ''' </summary>
 Public Class DalroTorTests
 
@@ -46,14 +46,46 @@ Public Class DalroTorTests
             Assert.Equal("LEY_20744", Ui.Hacer(Function() New CLegislacion().LegislacionparaBusqueda("LEY", "20744")).Tables(0).Rows(0)("id"))
             Assert.Equal(2, Ui.Hacer(Function() New CModelos().ConvenioparaBusqueda("Demanda", "TODAS LAS CATEGORIAS")).Tables(0).Rows.Count)
 
+            ' A failed download shows its message and leaves the window ready for another try.
             Servidor.Detener()
-            Dim xEsperado As String = Assert.Throws(Of WebException)(Sub() Call New WebClient().DownloadData("http://www.vendor.example/updates/info.zip")).Message
+            Dim xEsperado As String = Assert.Throws(Of WebException)(Sub() Call New WebClient().DownloadData("https://www.vendor.example/updates/info.zip")).Message
             Ui.Mensajes.Clear()
             Actualizar(Function(a) a.BtnAceptar)
             Assert.Equal({xEsperado}, Ui.Mensajes)
             Assert.Equal(0, Ui.Hacer(Function() xForm.ProgressBar.Value))
+            Assert.True(Ui.Hacer(Function() xForm.BtnActualizar.Enabled AndAlso xForm.Cursor Is Cursors.Default))
         Finally
             Servidor.Iniciar()
+            Limpiar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Actualizar_PaqueteDaniadoYNombreSinResolver()
+        Servidor.Iniciar()
+        Directory.SetCurrentDirectory(Application.StartupPath)
+        Dim xPaquete As String = Path.GetFullPath(Path.Combine(Application.StartupPath, "../../stubs/Servidor/bin/sitio/updates/info.zip"))
+        Dim xOriginal() As Byte = File.ReadAllBytes(xPaquete)
+        Dim xHosts As String = File.ReadAllText("/etc/hosts")
+        Try
+            ' A package that is not a zip stops the update with the message of its reading.
+            File.WriteAllText(xPaquete, "no es un zip")
+            Ui.Mensajes.Clear()
+            Dim xForm = Actualizar(Function(a) a.BtnAceptar)
+            Assert.Single(Ui.Mensajes)
+            Assert.Equal(0, Ui.Hacer(Function() xForm.ProgressBar.Value))
+            Assert.Equal(0, Ui.Hacer(Function() xForm.ListLog.Items(xForm.ListLog.Items.Count - 1).ImageIndex))
+
+            ' So does a site whose name does not resolve, from the first step.
+            File.WriteAllText("/etc/hosts", String.Join(vbLf, xHosts.Split(CChar(vbLf)).Where(Function(l) Not l.Contains("www.vendor.example"))))
+            Dim xEsperado As String = Assert.ThrowsAny(Of Exception)(Function() New NetworkInformation.Ping().Send("www.vendor.example", 30)).Message
+            Ui.Mensajes.Clear()
+            Actualizar(Function(a) a.BtnAceptar)
+            Assert.Equal({xEsperado}, Ui.Mensajes)
+            Assert.Equal(1, Ui.Hacer(Function() xForm.ListLog.Items.Count))
+        Finally
+            File.WriteAllText("/etc/hosts", xHosts)
+            File.WriteAllBytes(xPaquete, xOriginal)
             Limpiar()
         End Try
     End Sub

@@ -29,7 +29,7 @@ Public Class FrmPrincipal
     Private Sub FrmPrincipal_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         'Cerrando
         If xActualizado = False Then
-            If MsgBox("¿ Esta seguro de salir del Actualizador de Zallefen® ?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Actualizador Zallefen®") = MsgBoxResult.Yes Then
+            If MsgBox("¿ Esta seguro de salir del Actualizador de Zallefen® ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Actualizador Zallefen®") = MsgBoxResult.Yes Then
                 End
             Else
                 e.Cancel = True
@@ -92,6 +92,7 @@ Public Class FrmPrincipal
             'Control de Cerrar Zallefen
             If CerrarZallefen() = False Then
                 MsgBox("Para Continuar con la Actualizacion debe cerrar Zallefen.", MsgBoxStyle.Critical)
+                Exit Sub
             End If
             'Change puntero
             Cursor = Cursors.WaitCursor
@@ -131,7 +132,7 @@ Public Class FrmPrincipal
                 'Progreso(Barra):20%
                 Progreso("20")
                 Application.DoEvents()
-                If IO.Directory.Exists("updates") = False Then
+                If IO.Directory.Exists(Application.StartupPath + "/updates") = False Then
                     MkDir(Application.StartupPath + "/updates/")
                 End If
                 ListLog.Items(ListLog.Items.Count - 1).ImageIndex = 2
@@ -144,7 +145,7 @@ Public Class FrmPrincipal
                     Application.DoEvents()
                     '******************************
                     'INICIAMOS TAREA DE DESCARGA
-                    WebClient.DownloadFile(New Uri("http://www.vendor.example/updates/fojaswin.zip"), "updates/fojaswin.zip")
+                    WebClient.DownloadFile(New Uri("https://www.vendor.example/updates/fojaswin.zip"), Application.StartupPath + "/updates/fojaswin.zip")
                     WebClient.Dispose()
                     '******************************
                     'Indicamos Progreso
@@ -172,7 +173,7 @@ Public Class FrmPrincipal
                     Application.DoEvents()
                     '******************************
                     'INICIAMOS TAREA DE DESCARGA
-                    WebClient.DownloadFile(New Uri("http://www.vendor.example/updates/info.zip"), "updates/info.zip")
+                    WebClient.DownloadFile(New Uri("https://www.vendor.example/updates/info.zip"), Application.StartupPath + "/updates/info.zip")
                     WebClient.Dispose()
                     '******************************
                     'Indicamos Progreso
@@ -199,13 +200,16 @@ Public Class FrmPrincipal
                 ListLog.Items.Add("Proceso de Actualización Finalizado.", 2)
                 Application.DoEvents()
                 MsgBox("El Proceso de Actualizacion ha finalizado.", MsgBoxStyle.Information)
-            Catch exc As WebException
+            Catch exc As Exception
                 'Excepcion
                 MessageBox.Show(exc.Message)
                 'Fallo
                 Progreso("0")
                 ListLog.Items(ListLog.Items.Count - 1).ImageIndex = 0
                 'Salimos
+                xActualizando = False
+                BtnActualizar.Enabled = True
+                Cursor = Cursors.Default
                 Exit Sub
             End Try
             'Desactivamos Proceso de Actualizacion

@@ -1,7 +1,9 @@
 ' Stand-in for the sign-in web service (http://www.webservice.example/wservices/servicio_web_v.php,
 ' the SOAP operations of ZallefenDatos' net/zallefen/www1/Reference.vb) and for the vendor's download
 ' site (http://www.vendor.example: /mobile/novedades/folleto.jpg, /updates/fojaswin.zip and
-' /updates/info.zip). One plain HTTP server on 127.0.0.1 port 80; the hosts reach it through a line
+' /updates/info.zip, the packages also at https://www.vendor.example, where DalroTor takes them). One
+' HTTP server on 127.0.0.1 port 80, and HTTPS on port 443 with the certificate that the script
+' "certificado" beside it makes; the hosts reach it through a line
 ' "127.0.0.1 www.vendor.example www.webservice.example" in /etc/hosts. Users come from usuarios.txt
 ' (usuario;password;id;nombre), versions from versiones.txt (modulo;version), and the packages'
 ' databases from bases/modcct.sql and bases/info.sql, all beside the program.
@@ -22,6 +24,7 @@ Module Programa
         For Each xHost In {"www.webservice.example", "www.vendor.example", "127.0.0.1", "localhost"}
             xServidor.Prefixes.Add("http://" & xHost & ":80/")
         Next
+        xServidor.Prefixes.Add("https://www.vendor.example:443/")
         xServidor.Start()
         Console.WriteLine("Servidor escuchando en 127.0.0.1:80")
         Do
