@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 
 ''' <summary>
 ''' Starts and stops the stand-in server (stubs/Servidor) that the sign-in, the version check and
-''' the updater reach on 127.0.0.1:80.
+''' the updater reach on 127.0.0.1 (ports 80 and 443).
 ''' </summary>
 Public Module Servidor
     Private xProceso As Process
