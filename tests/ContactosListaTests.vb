@@ -15,10 +15,6 @@ Public Class ContactosListaTests
         File.Copy(Programa("config.xml"), "config.xml")
     End Sub
 
-    Private Function Todos(ByVal xfControl As Control) As IEnumerable(Of Control)
-        Return xfControl.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Todos(c)))
-    End Function
-
     Private Function Apellidos(ByVal xfLista As FrmContactos_Lista) As String
         Return Ui.Hacer(Function() String.Join(",", xfLista.GridContactos.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value)))
     End Function
@@ -130,20 +126,6 @@ Public Class ContactosListaTests
         Ui.Hacer(Sub() xLista.Close())
     End Sub
 
-    ''' <summary>Button1 warns, then Mono's open-file window takes the file's name.</summary>
-    Private Sub Elegir(ByVal xfImportar As FrmContactos_Importar, ByVal xfArchivo As String)
-        Ui.Lanzar(Sub() xfImportar.Button1.PerformClick())
-        Dim xDialogo As Form = Nothing
-        Ui.Esperar(Function()
-                       xDialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
-                       Return xDialogo IsNot Nothing
-                   End Function)
-        Ui.Hacer(Sub()
-                     Todos(xDialogo).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.GetFullPath(xfArchivo)
-                     Todos(xDialogo).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                 End Sub)
-    End Sub
-
     <Fact>
     Public Sub Importar_PideLosCamposObligatoriosEImportaElArchivo()
         Nueva()
@@ -154,11 +136,13 @@ Public Class ContactosListaTests
         Dim xImportar As FrmContactos_Importar = Ui.Ventana(Of FrmContactos_Importar)()
         Ui.Mensajes.Clear()
 
-        ' An empty file is refused with its message.
+        ' Button1 warns, then Mono's open-file window takes the file's name; an empty file is refused.
         File.WriteAllText("vacio.csv", "")
-        Elegir(xImportar, "vacio.csv")
+        Ui.Lanzar(Sub() xImportar.Button1.PerformClick())
+        Ui.ElegirArchivo("vacio.csv")
         Ui.Esperar(Function() Ui.Mensajes.Contains("El archivo esta vacio."))
-        Elegir(xImportar, "agenda.csv")
+        Ui.Lanzar(Sub() xImportar.Button1.PerformClick())
+        Ui.ElegirArchivo("agenda.csv")
         Ui.Esperar(Function() xImportar.Button2.Enabled)
         Assert.Equal("Cantidad de Columnas : 5|Cantidad de Registros a Importar : 2", Ui.Hacer(Function() xImportar.LblColumnas.Text & "|" & xImportar.LblCantReg.Text))
 

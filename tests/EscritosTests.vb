@@ -19,24 +19,10 @@ Public Class EscritosTests
         Return DirectCast(xfEditor.Richeditcontrol1.Controls(0), RichTextBox)
     End Function
 
-    Private Function Todos(ByVal xfControl As Control) As IEnumerable(Of Control)
-        Return xfControl.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Todos(c)))
-    End Function
-
     ''' <summary>Opens xfArchivo with BtnAbrirEscrito, choosing file type xfTipo (1 to 5) in the dialog.</summary>
     Private Sub Abrir(ByVal xfEditor As FrmEscritos_Nuevo, ByVal xfArchivo As String, ByVal xfTipo As Integer)
         Ui.Lanzar(Sub() Hallar(Of Button)(xfEditor, "BtnAbrirEscrito").PerformClick())
-        Dim xDialogo As Form = Nothing
-        Ui.Esperar(Function()
-                       xDialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
-                       Return xDialogo IsNot Nothing
-                   End Function)
-        Ui.Hacer(Sub()
-                     Dim xListas = Todos(xDialogo).OfType(Of ComboBox).ToList
-                     xListas.First(Function(c) c.Items.Cast(Of Object).Any(Function(i) i.ToString.Contains("(*.txt)"))).SelectedIndex = xfTipo - 1
-                     xListas.First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.GetFullPath(xfArchivo)
-                     Todos(xDialogo).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                 End Sub)
+        Ui.ElegirArchivo(xfArchivo, xfTipo)
         Ui.Terminar()
     End Sub
 

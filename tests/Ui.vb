@@ -111,6 +111,28 @@ Public Module Ui
         Return xForm
     End Function
 
+    ''' <summary>
+    ''' Waits for Mono's open-file window, chooses file type xfTipo (1 and up; 0 keeps it), types
+    ''' xfArchivo's full path and presses Open.
+    ''' </summary>
+    Public Sub ElegirArchivo(ByVal xfArchivo As String, Optional ByVal xfTipo As Integer = 0)
+        Dim xDialogo As Form = Nothing
+        Esperar(Function()
+                    xDialogo = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Visible AndAlso f.GetType.Name = "DialogForm")
+                    Return xDialogo IsNot Nothing
+                End Function)
+        Hacer(Sub()
+                  Dim xListas = Todos(xDialogo).OfType(Of ComboBox).ToList
+                  If xfTipo > 0 Then xListas.First(Function(c) c.Items.Cast(Of Object).Any(Function(i) i.ToString.Contains("(*.txt)"))).SelectedIndex = xfTipo - 1
+                  xListas.First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = IO.Path.GetFullPath(xfArchivo)
+                  Todos(xDialogo).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+              End Sub)
+    End Sub
+
+    Private Function Todos(ByVal xfControl As Control) As IEnumerable(Of Control)
+        Return xfControl.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Todos(c)))
+    End Function
+
     ''' <summary>The control of a form, or the one a DotNetBar or DevExpress item shows, found by name.</summary>
     Public Function Hallar(Of T As Control)(ByVal xfForm As Control, ByVal xfNombre As String) As T
         Return DirectCast(xfForm.Controls.Find(xfNombre, True)(0), T)
