@@ -59,7 +59,7 @@ Public Class FrmPrincipal
         Try
             'MatarZallefen
             'Inicializamos Proceso
-            Dim Proceso As New Process
+            Dim Proceso As Process
             'Creamos Array con los procesos actualmente en ejecucion
             Dim NombreProceso As String = "Zallefen"
             Dim Procesos As Array = Process.GetProcessesByName(NombreProceso)
@@ -79,7 +79,7 @@ Public Class FrmPrincipal
     Private Function EsZallefen(ByVal xfId As Integer) As Boolean
         'Linea de comandos del proceso sin las opciones: mono, el programa y sus argumentos
         Try
-            Dim xArgs() As String = IO.File.ReadAllText("/proc/" & xfId & "/cmdline").Split(ChrW(0)).Where(Function(xA) Not xA.StartsWith("-")).ToArray()
+            Dim xArgs() As String = IO.File.ReadAllText("/proc/" & xfId & "/cmdline").Split(ControlChars.NullChar).Where(Function(xA) Not xA.StartsWith("-")).ToArray()
             Return xArgs.Length > 1 AndAlso GetFileName(xArgs(0)).StartsWith("mono") AndAlso GetFileName(xArgs(1)) = "Zallefen.exe"
         Catch ex As Exception
             Return False
