@@ -272,7 +272,7 @@ Public Class CFichas
     ''' </summary>
     Public Function ActualizarFichasSinMov() As Boolean
         Try
-            ' Reading: case files in progress unchanged (fecha_mod) for six months become SIN MOVIMIENTO; changed ones go back to EN TRAMITE.
+            ' Case files in progress unchanged (fecha_mod) for six months become SIN MOVIMIENTO; changed ones go back to EN TRAMITE.
             Return xBase.Ejecutar("UPDATE fichas_cab SET avance = CASE WHEN fecha_mod < @fecha THEN 'SIN MOVIMIENTO' ELSE 'EN TRAMITE' END " _
                             & "WHERE avance IN ('EN TRAMITE', 'SIN MOVIMIENTO')", "@fecha", Now.AddMonths(-6).ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture))
         Catch ex As Exception
@@ -288,7 +288,7 @@ Public Class CFichas
             If Not Directory.Exists("fichas") Then
                 FileIO.FileSystem.CreateDirectory("fichas")
             End If
-            ' Reading: folders named by a case file's row (_id) move to fichas/<id_fichacab>, where filings are saved and read.
+            ' Folders named by a case file's row (_id) move to fichas/<id_fichacab>, where filings are saved and read.
             For Each xFila As DataRow In xBase.Leer("Fichas_Cab", "Select _id, id_fichacab From fichas_cab WHERE id_fichacab <> ''").Tables(0).Rows
                 Dim xViejo As String = "fichas/" & xFila("_id").ToString
                 Dim xNuevo As String = "fichas/" & xFila("id_fichacab").ToString
