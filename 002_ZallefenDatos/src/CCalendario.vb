@@ -194,10 +194,10 @@ Public Class CCalendario
 
     End Function
     ''' <summary>
-    ''' Lists all events except ANULADO, sorted by start date and time. xfIntresico True matches
+    ''' Lists all events except ANULADO, sorted by start date and time. xfIntrinseco True matches
     ''' xfDato anywhere in the column; False matches only its start.
     ''' </summary>
-    Public Function EventoparaBusqueda(Optional xfCampo As String = "", Optional xfDato As String = "", Optional xfIntresico As Boolean = False) As DataSet
+    Public Function EventoparaBusqueda(Optional xfCampo As String = "", Optional xfDato As String = "", Optional xfIntrinseco As Boolean = False) As DataSet
         Dim MiDataSet As New DataSet("Calendario")
 
 
@@ -214,7 +214,7 @@ Public Class CCalendario
                 consulta = "Select id_evento, fecha_desde, fecha_hasta, hora_desde, hora_hasta, titulo, descripcion, ficha_asociada, activar_alerta , estado  From calendarios WHERE estado <> 'ANULADO'"
                 ' An empty xfDato applies no filter, and xfCampo is then ignored.
                 If xfDato <> "" Then
-                    If xfIntresico = True Then
+                    If xfIntrinseco = True Then
                         ' Only quotes are escaped, so % and _ typed in xfDato still act as LIKE
                         ' wildcards.
                         consulta = consulta & " AND ( " & SqlCampo(xfCampo) & " LIKE '%" & SqlTexto(xfDato) & "%' )"
