@@ -28,7 +28,6 @@ Public Class CBase
             Return True
 
         Catch ex As Exception
-            Dim str As String = ex.Message
             Return False
 
         End Try
@@ -55,7 +54,6 @@ Public Class CBase
             Return True
 
         Catch ex As Exception
-            Dim str As String = ex.Message
             Return False
 
         End Try
@@ -89,7 +87,6 @@ Public Class CBase
             End Using
 
         Catch ex As Exception
-            Dim str As String = ex.Message
 
         End Try
 

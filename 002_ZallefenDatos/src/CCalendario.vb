@@ -31,7 +31,7 @@ Public Class CCalendario
             randomString += Mid$(AB, rnd.Next(AB.Length) + 1, 1)
         Next
 
-        Return "ewu-" & randomString.ToString
+        Return "ewu-" & randomString
     End Function
     ''' <summary>
     ''' Doubles single quotes so the value fits inside a '...' literal, e.g. O'Brien becomes
@@ -297,8 +297,6 @@ Public Class CCalendario
     ''' </summary>
     Public Function ExisteEvento(ByVal xfID As String) As Boolean
         Dim MiDataSet As New DataSet("Eventos")
-        Dim xfRetorno As xEvento
-        xfRetorno = New xEvento
         Try
             Dim obfoj_datos As New CBase
             Dim strconeccion As String
@@ -393,8 +391,6 @@ Public Class CCalendario
         Dim xfID As Integer
         Dim idEnBlanco As Boolean = True
         Dim xfCodigo As String = ""
-        Dim xfRetorno As xEvento
-        xfRetorno = New xEvento
         Try
             Dim obfoj_datos As New CBase
             Dim strconeccion As String
