@@ -43,19 +43,19 @@ Partial Class FrmLegislacion
         Me.ItemPanel2 = New DevComponents.DotNetBar.ItemPanel()
         Me.ItemContainer2 = New DevComponents.DotNetBar.ItemContainer()
         Me.BtnConstitucion01 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion02 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion03 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion04 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion05 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion06 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnCcontitucion07 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion08 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion09 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion10 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion11 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion12 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion13 = New DevComponents.DotNetBar.ButtonItem()
-        Me.BtnContitucion14 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion02 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion03 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion04 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion05 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion06 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion07 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion08 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion09 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion10 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion11 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion12 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion13 = New DevComponents.DotNetBar.ButtonItem()
+        Me.BtnConstitucion14 = New DevComponents.DotNetBar.ButtonItem()
         Me.BtnConstitucion15 = New DevComponents.DotNetBar.ButtonItem()
         Me.BtnConstitucion16 = New DevComponents.DotNetBar.ButtonItem()
         Me.BtnConstitucion17 = New DevComponents.DotNetBar.ButtonItem()
@@ -373,7 +373,7 @@ Partial Class FrmLegislacion
         Me.ItemContainer2.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.ItemContainer2.LayoutOrientation = DevComponents.DotNetBar.eOrientation.Vertical
         Me.ItemContainer2.Name = "ItemContainer2"
-        Me.ItemContainer2.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.BtnConstitucion01, Me.BtnContitucion02, Me.BtnContitucion03, Me.BtnContitucion04, Me.BtnContitucion05, Me.BtnContitucion06, Me.BtnCcontitucion07, Me.BtnContitucion08, Me.BtnContitucion09, Me.BtnContitucion10, Me.BtnContitucion11, Me.BtnContitucion12, Me.BtnContitucion13, Me.BtnContitucion14, Me.BtnConstitucion15, Me.BtnConstitucion16, Me.BtnConstitucion17, Me.BtnConstitucion18, Me.BtnConstitucion19, Me.BtnConstitucion20, Me.BtnConstitucion21, Me.BtnConstitucion22, Me.BtnConstitucion23, Me.BtnConstitucion24})
+        Me.ItemContainer2.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.BtnConstitucion01, Me.BtnConstitucion02, Me.BtnConstitucion03, Me.BtnConstitucion04, Me.BtnConstitucion05, Me.BtnConstitucion06, Me.BtnConstitucion07, Me.BtnConstitucion08, Me.BtnConstitucion09, Me.BtnConstitucion10, Me.BtnConstitucion11, Me.BtnConstitucion12, Me.BtnConstitucion13, Me.BtnConstitucion14, Me.BtnConstitucion15, Me.BtnConstitucion16, Me.BtnConstitucion17, Me.BtnConstitucion18, Me.BtnConstitucion19, Me.BtnConstitucion20, Me.BtnConstitucion21, Me.BtnConstitucion22, Me.BtnConstitucion23, Me.BtnConstitucion24})
         Me.ItemContainer2.TitleStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         '
         'BtnConstitucion01
@@ -384,109 +384,109 @@ Partial Class FrmLegislacion
         Me.BtnConstitucion01.Name = "BtnConstitucion01"
         Me.BtnConstitucion01.Text = "Ciudad Autónoma de Buenos Aires"
         '
-        'BtnContitucion02
+        'BtnConstitucion02
         '
-        Me.BtnContitucion02.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion02.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion02.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion02.Name = "BtnContitucion02"
-        Me.BtnContitucion02.Text = "Provincia de Buenos Aires"
+        Me.BtnConstitucion02.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion02.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion02.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion02.Name = "BtnConstitucion02"
+        Me.BtnConstitucion02.Text = "Provincia de Buenos Aires"
         '
-        'BtnContitucion03
+        'BtnConstitucion03
         '
-        Me.BtnContitucion03.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion03.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion03.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion03.Name = "BtnContitucion03"
-        Me.BtnContitucion03.Text = "Provincia de Catamarca"
+        Me.BtnConstitucion03.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion03.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion03.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion03.Name = "BtnConstitucion03"
+        Me.BtnConstitucion03.Text = "Provincia de Catamarca"
         '
-        'BtnContitucion04
+        'BtnConstitucion04
         '
-        Me.BtnContitucion04.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion04.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion04.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion04.Name = "BtnContitucion04"
-        Me.BtnContitucion04.Text = "Provincia de Chaco"
+        Me.BtnConstitucion04.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion04.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion04.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion04.Name = "BtnConstitucion04"
+        Me.BtnConstitucion04.Text = "Provincia de Chaco"
         '
-        'BtnContitucion05
+        'BtnConstitucion05
         '
-        Me.BtnContitucion05.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion05.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion05.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion05.Name = "BtnContitucion05"
-        Me.BtnContitucion05.Text = "Provincia de Chubut"
+        Me.BtnConstitucion05.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion05.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion05.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion05.Name = "BtnConstitucion05"
+        Me.BtnConstitucion05.Text = "Provincia de Chubut"
         '
-        'BtnContitucion06
+        'BtnConstitucion06
         '
-        Me.BtnContitucion06.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion06.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion06.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion06.Name = "BtnContitucion06"
-        Me.BtnContitucion06.Text = "Provincia de Cordoba"
+        Me.BtnConstitucion06.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion06.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion06.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion06.Name = "BtnConstitucion06"
+        Me.BtnConstitucion06.Text = "Provincia de Cordoba"
         '
-        'BtnCcontitucion07
+        'BtnConstitucion07
         '
-        Me.BtnCcontitucion07.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnCcontitucion07.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnCcontitucion07.Image = My.Resources.Resources.ley_icon
-        Me.BtnCcontitucion07.Name = "BtnCcontitucion07"
-        Me.BtnCcontitucion07.Text = "Provincia de Corrientes"
+        Me.BtnConstitucion07.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion07.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion07.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion07.Name = "BtnConstitucion07"
+        Me.BtnConstitucion07.Text = "Provincia de Corrientes"
         '
-        'BtnContitucion08
+        'BtnConstitucion08
         '
-        Me.BtnContitucion08.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion08.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion08.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion08.Name = "BtnContitucion08"
-        Me.BtnContitucion08.Text = "Provincia de Entre Rios"
+        Me.BtnConstitucion08.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion08.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion08.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion08.Name = "BtnConstitucion08"
+        Me.BtnConstitucion08.Text = "Provincia de Entre Rios"
         '
-        'BtnContitucion09
+        'BtnConstitucion09
         '
-        Me.BtnContitucion09.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion09.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion09.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion09.Name = "BtnContitucion09"
-        Me.BtnContitucion09.Text = "Provincia de Formosa"
+        Me.BtnConstitucion09.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion09.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion09.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion09.Name = "BtnConstitucion09"
+        Me.BtnConstitucion09.Text = "Provincia de Formosa"
         '
-        'BtnContitucion10
+        'BtnConstitucion10
         '
-        Me.BtnContitucion10.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion10.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion10.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion10.Name = "BtnContitucion10"
-        Me.BtnContitucion10.Text = "Provincia de Jujuy"
+        Me.BtnConstitucion10.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion10.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion10.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion10.Name = "BtnConstitucion10"
+        Me.BtnConstitucion10.Text = "Provincia de Jujuy"
         '
-        'BtnContitucion11
+        'BtnConstitucion11
         '
-        Me.BtnContitucion11.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion11.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion11.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion11.Name = "BtnContitucion11"
-        Me.BtnContitucion11.Text = "Provincia de La Pampa"
+        Me.BtnConstitucion11.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion11.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion11.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion11.Name = "BtnConstitucion11"
+        Me.BtnConstitucion11.Text = "Provincia de La Pampa"
         '
-        'BtnContitucion12
+        'BtnConstitucion12
         '
-        Me.BtnContitucion12.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion12.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion12.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion12.Name = "BtnContitucion12"
-        Me.BtnContitucion12.Text = "Provincia de La Rioja"
+        Me.BtnConstitucion12.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion12.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion12.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion12.Name = "BtnConstitucion12"
+        Me.BtnConstitucion12.Text = "Provincia de La Rioja"
         '
-        'BtnContitucion13
+        'BtnConstitucion13
         '
-        Me.BtnContitucion13.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion13.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion13.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion13.Name = "BtnContitucion13"
-        Me.BtnContitucion13.Text = "Provincia de Mendoza"
+        Me.BtnConstitucion13.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion13.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion13.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion13.Name = "BtnConstitucion13"
+        Me.BtnConstitucion13.Text = "Provincia de Mendoza"
         '
-        'BtnContitucion14
+        'BtnConstitucion14
         '
-        Me.BtnContitucion14.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.BtnContitucion14.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BtnContitucion14.Image = My.Resources.Resources.ley_icon
-        Me.BtnContitucion14.Name = "BtnContitucion14"
-        Me.BtnContitucion14.Text = "Provincia de Misiones"
+        Me.BtnConstitucion14.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.BtnConstitucion14.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BtnConstitucion14.Image = My.Resources.Resources.ley_icon
+        Me.BtnConstitucion14.Name = "BtnConstitucion14"
+        Me.BtnConstitucion14.Text = "Provincia de Misiones"
         '
         'BtnConstitucion15
         '
@@ -837,8 +837,8 @@ Partial Class FrmLegislacion
     Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
     Friend WithEvents BtnCodigo01 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnConstitucion01 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion02 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion03 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion02 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion03 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnCodigo02 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnCodigo03 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnCodigo04 As DevComponents.DotNetBar.ButtonItem
@@ -846,17 +846,17 @@ Partial Class FrmLegislacion
     Friend WithEvents BtnCodigo06 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnCodigo07 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnCodigo08 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion04 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion05 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion06 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnCcontitucion07 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion08 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion09 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion10 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion11 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion12 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion13 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents BtnContitucion14 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion04 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion05 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion06 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion07 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion08 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion09 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion10 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion11 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion12 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion13 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnConstitucion14 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnConstitucion15 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnConstitucion16 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents BtnConstitucion17 As DevComponents.DotNetBar.ButtonItem

@@ -112,7 +112,7 @@ Public Class FrmLegislacion
     ''' <summary>
     ''' This is the same as Codigos, with the type fixed to "CONSTITUCION".
     ''' </summary>
-    Sub Contitucion(ByVal xfCodigo As String)
+    Sub Constitucion(ByVal xfCodigo As String)
         Cursor.Current = Cursors.WaitCursor
         System.Windows.Forms.Application.DoEvents()
         Dim xdata As New DataSet
@@ -165,99 +165,99 @@ Public Class FrmLegislacion
 #Region "Constituciones"
 
     Private Sub BtnConstitucion01_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion01.Click
-        Contitucion("CIUDAD DE BUENOS AIRES")
+        Constitucion("CIUDAD DE BUENOS AIRES")
     End Sub
 
-    Private Sub BtnContitucion02_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion02.Click
-        Contitucion("BUENOS AIRES")
+    Private Sub BtnConstitucion02_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion02.Click
+        Constitucion("BUENOS AIRES")
     End Sub
 
-    Private Sub BtnContitucion03_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion03.Click
-        Contitucion("CATAMARCA")
+    Private Sub BtnConstitucion03_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion03.Click
+        Constitucion("CATAMARCA")
     End Sub
 
-    Private Sub BtnContitucion04_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion04.Click
-        Contitucion("CHACO")
+    Private Sub BtnConstitucion04_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion04.Click
+        Constitucion("CHACO")
     End Sub
 
-    Private Sub BtnContitucion05_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion05.Click
-        Contitucion("CHUBUT")
+    Private Sub BtnConstitucion05_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion05.Click
+        Constitucion("CHUBUT")
     End Sub
 
-    Private Sub BtnContitucion06_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion06.Click
-        Contitucion("CORDOBA")
+    Private Sub BtnConstitucion06_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion06.Click
+        Constitucion("CORDOBA")
     End Sub
 
-    Private Sub BtnCcontitucion07_Click(sender As Object, e As System.EventArgs) Handles BtnCcontitucion07.Click
-        Contitucion("CORRIENTES")
+    Private Sub BtnConstitucion07_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion07.Click
+        Constitucion("CORRIENTES")
     End Sub
 
-    Private Sub BtnContitucion08_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion08.Click
-        Contitucion("ENTRE RIOS")
+    Private Sub BtnConstitucion08_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion08.Click
+        Constitucion("ENTRE RIOS")
     End Sub
 
-    Private Sub BtnContitucion09_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion09.Click
-        Contitucion("FORMOSA")
+    Private Sub BtnConstitucion09_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion09.Click
+        Constitucion("FORMOSA")
     End Sub
 
-    Private Sub BtnContitucion10_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion10.Click
-        Contitucion("JUJUY")
+    Private Sub BtnConstitucion10_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion10.Click
+        Constitucion("JUJUY")
     End Sub
 
-    Private Sub BtnContitucion11_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion11.Click
-        Contitucion("LA PAMPA")
+    Private Sub BtnConstitucion11_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion11.Click
+        Constitucion("LA PAMPA")
     End Sub
 
-    Private Sub BtnContitucion12_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion12.Click
-        Contitucion("LA RIOJA")
+    Private Sub BtnConstitucion12_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion12.Click
+        Constitucion("LA RIOJA")
     End Sub
 
-    Private Sub BtnContitucion13_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion13.Click
-        Contitucion("MENDOZA")
+    Private Sub BtnConstitucion13_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion13.Click
+        Constitucion("MENDOZA")
     End Sub
 
-    Private Sub BtnContitucion14_Click(sender As Object, e As System.EventArgs) Handles BtnContitucion14.Click
-        Contitucion("MISIONES")
+    Private Sub BtnConstitucion14_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion14.Click
+        Constitucion("MISIONES")
     End Sub
 
     Private Sub BtnConstitucion15_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion15.Click
-        Contitucion("NEUQUEN")
+        Constitucion("NEUQUEN")
     End Sub
 
     Private Sub BtnConstitucion16_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion16.Click
-        Contitucion("RIO NEGRO")
+        Constitucion("RIO NEGRO")
     End Sub
 
     Private Sub BtnConstitucion17_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion17.Click
-        Contitucion("SALTA")
+        Constitucion("SALTA")
     End Sub
 
     Private Sub BtnConstitucion18_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion18.Click
-        Contitucion("SAN JUAN")
+        Constitucion("SAN JUAN")
     End Sub
 
     Private Sub BtnConstitucion19_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion19.Click
-        Contitucion("SAN LUIS")
+        Constitucion("SAN LUIS")
     End Sub
 
     Private Sub BtnConstitucion20_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion20.Click
-        Contitucion("SANTA CRUZ")
+        Constitucion("SANTA CRUZ")
     End Sub
 
     Private Sub BtnConstitucion21_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion21.Click
-        Contitucion("SANTA FE")
+        Constitucion("SANTA FE")
     End Sub
 
     Private Sub BtnConstitucion22_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion22.Click
-        Contitucion("SANTIAGO DEL ESTERO")
+        Constitucion("SANTIAGO DEL ESTERO")
     End Sub
 
     Private Sub BtnConstitucion23_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion23.Click
-        Contitucion("TIERRA DEL FUEGO")
+        Constitucion("TIERRA DEL FUEGO")
     End Sub
 
     Private Sub BtnConstitucion24_Click(sender As Object, e As System.EventArgs) Handles BtnConstitucion24.Click
-        Contitucion("TUCUMAN")
+        Constitucion("TUCUMAN")
     End Sub
 #End Region
 End Class
