@@ -173,7 +173,7 @@ Public Class FrmContactos_Lista
         FiltroRapido("u-v")
     End Sub
 
-    Private Sub BtnXW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWX.Click
+    Private Sub BtnWX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWX.Click
         FiltroRapido("w-x")
     End Sub
 

@@ -15,7 +15,7 @@ Public Class FrmVersionNueva
     End Sub
 
     '''Proceso para cargar la imagen descargada del Web
-    Private Sub FrmPopup_View_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmVersionNueva_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Must match the path ImportarDatos downloads to; this only points at the file, so
         ' ImportarDatos has to run first.
         PictureBox1.ImageLocation = Application.StartupPath & "/temp/folleto.jpg"
