@@ -105,8 +105,7 @@ Public Class FrmContactos_Lista
     End Sub
     Public Sub EliminarContacto()
         If GridContactos.SelectedRows.Count > 0 Then
-            ' 4 is MsgBoxStyle.YesNo, so the box offers Yes and No.
-            If MsgBox("¿Confirma eliminar el contácto?", MsgBoxStyle.Question + 4) = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma eliminar el contácto?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' Cells(0) is the hidden ID column.
                 If xDatos.EliminarContacto(GridContactos.SelectedRows(0).Cells(0).Value) Then
                     MsgBox("Se ha eliminado el Contácto!", MsgBoxStyle.Information)

@@ -73,14 +73,14 @@ Partial Public Class FrmEscritos_Nuevo
     Sub CargarTexto()
         'CARGO DATOS EN EL ESCRITO
         Richeditcontrol1.Document.AppendText("TITULO")
-        Richeditcontrol1.Document.AppendText(Chr(13) + Chr(10))
-        Richeditcontrol1.Document.AppendText(Chr(13) + Chr(10))
+        Richeditcontrol1.Document.AppendText(vbCrLf)
+        Richeditcontrol1.Document.AppendText(vbCrLf)
         ' The case name is quoted as actor c/ demandado s/ proceso.
         Richeditcontrol1.Document.AppendText("....... de la parte ..... inscripto al T° ... F° ... " & "'COLEGIO'" & "...... manteniendo el domicilio legal, en los autos : " & "'" + xActor + " c/ " + xDemandado + " s/ " + xProceso + "'" + " (EXPEDIENTE N° :" + xExpediente + ")" + " a VS. respetuosamente me presento y digo:")
-        Richeditcontrol1.Document.AppendText(Chr(13) + Chr(10))
-        Richeditcontrol1.Document.AppendText(Chr(13) + Chr(10))
-        Richeditcontrol1.Document.AppendText("Proveer de conformidad que," & Chr(13) & Chr(10) & "SERA JUSTICIA")
-        Richeditcontrol1.Document.AppendText(Chr(13) & Chr(10))
+        Richeditcontrol1.Document.AppendText(vbCrLf)
+        Richeditcontrol1.Document.AppendText(vbCrLf)
+        Richeditcontrol1.Document.AppendText("Proveer de conformidad que," & vbCrLf & "SERA JUSTICIA")
+        Richeditcontrol1.Document.AppendText(vbCrLf)
         Richeditcontrol1.Document.AppendText("JUZ/TRIB : " & xJuzgado & "")
         ' Paragraphs are 0 title, 1 blank, 2 body, 3 blank, 4 "Proveer...", 5 "SERA JUSTICIA", 6
         ' court. Adding or removing a line break above shifts these indexes.

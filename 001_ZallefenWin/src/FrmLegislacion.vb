@@ -82,8 +82,8 @@ Public Class FrmLegislacion
     End Sub
 
     Private Sub TxtBusqueda_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TxtBusqueda.KeyPress
-        ' Chr(13) is Enter, so pressing it in the box runs the same search as the button.
-        If e.KeyChar = Chr(13) Then
+        ' Enter in the box runs the same search as the button.
+        If e.KeyChar = ControlChars.Cr Then
             GenerarDatos()
         End If
     End Sub
