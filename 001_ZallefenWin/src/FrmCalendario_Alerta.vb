@@ -55,9 +55,8 @@ Public Class FrmCalendario_Alerta
         ' End is counted from now: at 23:50, 45 minutes gives next day's date and hora_hasta
         ' "0:35".
         Dim xAhora As Date = Now
-        Dim newAhora As Date = xAhora.AddMinutes(xMin)
         Dim xFechaDesde As Date = CDate(xfEvento.fecha_desde)
-        Dim xFechaHasta As Date = CDate(newAhora)
+        Dim xFechaHasta As Date = xAhora.AddMinutes(xMin)
 
         With xfEvento
             ' Start date is reformatted as year-month-day; start time stays as loaded.

@@ -31,10 +31,8 @@ Public Class FrmContactos_Lista
         ' cannot read throws back through Actualizar. The path is relative to the working
         ' directory.
         Dim xDoc As XDocument = XDocument.Load("config.xml")
-        Dim xBuscar As String
-        xBuscar = xDoc.<zallefen>.<contactos>.<grilla>.Value
-        Dim xfConfig As String = xBuscar
-        Dim xOpciones() As String = xfConfig.Split("-")
+        Dim xConfig As String = xDoc.<zallefen>.<contactos>.<grilla>.Value
+        Dim xOpciones() As String = xConfig.Split("-")
         ' An empty value splits into one part, so the loop changes nothing.
         For i As Integer = 1 To xOpciones.Length - 1
             ' Part i sets column i+1, so part 1 drives Apellidos (column 2). Part 0 and columns

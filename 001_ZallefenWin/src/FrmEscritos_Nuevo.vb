@@ -43,13 +43,8 @@ Partial Public Class FrmEscritos_Nuevo
         Richeditcontrol1.RemoveShortcutKey(Keys.Control, Keys.O)
         Richeditcontrol1.RemoveShortcutKey(Keys.Control, Keys.I)
 
-        Dim xPaginaTOT As Integer
-        Dim xPagTAct As Integer
-
         Dim sa As New DevExpress.XtraRichEdit.Commands.SelectAllCommand(Richeditcontrol1)
         Richeditcontrol1.AssignShortcutKeyToCommand(Keys.Control, Keys.E, sa.Id)
-        xPagTAct = Richeditcontrol1.Views.PrintLayoutView.CurrentPageIndex
-        xPaginaTOT = Richeditcontrol1.Views.PrintLayoutView.PageCount
 
         'CONFIGURO PARAMETROS DEL EDITOR
         CargarConfInicial()
@@ -91,8 +86,7 @@ Partial Public Class FrmEscritos_Nuevo
 
     Private Sub PAGINAS_ST()
         'LLENO PANEL PAGINAS
-        Dim xPagTAct, xPaginaTOT As Integer
-        xPagTAct = Richeditcontrol1.Views.PrintLayoutView.CurrentPageIndex
+        Dim xPaginaTOT As Integer
         xPaginaTOT = Richeditcontrol1.Views.PrintLayoutView.PageCount
         ' Only the total is shown, and it is refreshed on every text change.
         LblPaginas.Text = "  Paginas " & xPaginaTOT
@@ -103,10 +97,9 @@ Partial Public Class FrmEscritos_Nuevo
 
         'CONFIGURAMOS EL DOCUMENTO
         Dim xc As Integer = 0
-        Dim xt As Integer = 0
 
         ' Unlike the preset buttons, this sets every section, not only the first.
-        For xc = xt To Richeditcontrol1.Document.Sections.Count - 1
+        For xc = 0 To Richeditcontrol1.Document.Sections.Count - 1
             Richeditcontrol1.Document.Sections(xc).Page.PaperKind = Drawing.Printing.PaperKind.A4
             Richeditcontrol1.Document.Sections(xc).Page.Landscape = False
             ' These are the same paper and margins as the SCBA preset.

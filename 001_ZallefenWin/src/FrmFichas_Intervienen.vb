@@ -32,7 +32,6 @@ Public Class FrmFichas_Intervienen
     Private Sub Guardar()
 
         Dim xRecFIN = New ZallefenDatos.CFichas.xFichaInt
-        xRecFIN = Nothing
         'valido no sea un campo vacio
         If Validar() = True Then
 
