@@ -237,42 +237,42 @@ Public Class FrmCalculos
 
     Public Sub CalcularDespido()
         Try
-        Dim Antiguedad, vacpend, dvacMesTrab, DiasDelMes As Double
+        Dim DiasSemestre, vacpend, DiasDelAnio, DiasDelMes As Double
         Dim totalIndemAntig As Double
 
         Dim SacProporcional, indemPrevio, sacIndemPrevio, IndemIntegrMes, sacIndemIntegrMes As Double
         Dim vacNoGozadas, ImporteVacNoGozadas, SacVacNoGozadas As Double
         Dim TotalRemun As Double
 
-        Dim Indemizaciones, SubTotalSueldo, SubTotalNoRemun As Double
+        Dim Antiguedad, SubTotalSueldo, SubTotalNoRemun As Double
         Dim jubilacDesc, ley19032Desc, obraSocialDesc, sindicatoDesc As Double
         Dim TotalDesc2 As Double
 
         Dim Result1 As String
 
         SubTotalSueldo = CDbl(TxtDespidos3.Text) ' Remuneración
-        Antiguedad = CDbl(TxtDespidos6.Text)
+        DiasSemestre = CDbl(TxtDespidos6.Text)
 
         ' TxtDespidos6 holds the days worked in the semester. Half a salary is spread over 180
         ' days: 100000 / 2 / 180 x 90 = 25000.
-        SacProporcional = SubTotalSueldo / 2 / 180 * Antiguedad
+        SacProporcional = SubTotalSueldo / 2 / 180 * DiasSemestre
         TotalRemun = SubTotalSueldo + SacProporcional 'SubTotalRemunerativo'
 
 
-        Indemizaciones = CDbl(TxtDespidos5.Text)
+        Antiguedad = CDbl(TxtDespidos5.Text)
 
         ' TxtDespidos5 is the seniority figure, multiplied by one salary each. For example, 100000
         ' x 6 = 600000.
-        totalIndemAntig = SubTotalSueldo * Indemizaciones
+        totalIndemAntig = SubTotalSueldo * Antiguedad
         vacpend = CDbl(TxtDespidos4.Text)
 
-        dvacMesTrab = CDbl(TxtDespidos7.Text)
+        DiasDelAnio = CDbl(TxtDespidos7.Text)
         DiasDelMes = CDbl(TxtDespidos9.Text)
 
 
         ' Annual vacation days prorated over a 360-day year by the days worked. For example, 14 /
         ' 360 x 180 = 7.
-        vacNoGozadas = vacpend / 360 * dvacMesTrab
+        vacNoGozadas = vacpend / 360 * DiasDelAnio
         ' Writes the prorated days back to the read-only field, so the user sees the figure used
         ' below.
         TxtDespidos8.Text = vacNoGozadas
@@ -284,7 +284,7 @@ Public Class FrmCalculos
 
         ' Two salaries of notice only when seniority is strictly above 5; a value of exactly 5
         ' gets one.
-        If Indemizaciones > 5 Then
+        If Antiguedad > 5 Then
 
             indemPrevio = SubTotalSueldo * 2
         Else
