@@ -1,6 +1,6 @@
 Public Class FrmSplash
     Private xAvance As Integer
-    Private xII As Integer
+    Private xPaso As Integer
     Private xDatos As New ZallefenDatos.CSQLite
     Private xDatosF As New ZallefenDatos.CFichas
     Private xDatoscv As New ZallefenDatos.CConvenios
@@ -20,14 +20,14 @@ Public Class FrmSplash
 
         End Try
         xAvance = 0
-        xII = 0
+        xPaso = 0
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The bar starts 55 wide and grows 55 per tick on a 548-pixel track, so tick 9 reaches 550
         ' and finishes, while ticks 6 to 8 only widen the bar.
         xAvance = pb_avance.Width + 55
 
-        xII = xII + 1
+        xPaso = xPaso + 1
         If xAvance > 548 Then
             ' Clamp to the track width so the bar never overruns it.
             pb_avance.Width = 548
@@ -40,7 +40,7 @@ Public Class FrmSplash
             My.Computer.Audio.Stop()
 
         Else
-            Select Case xII
+            Select Case xPaso
                 Case 1
                     LblProgress.Text = "Verificando Licencia..."
                     Application.DoEvents()
