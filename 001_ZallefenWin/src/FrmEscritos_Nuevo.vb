@@ -151,13 +151,13 @@ Partial Public Class FrmEscritos_Nuevo
         Try
 
             ' Margins are set before PageCount is read, since they change how the text breaks into
-            ' pages and so the total u.
+            ' pages and so the total xPaginas.
             Richeditcontrol1.Document.Sections(0).Margins.Left = xMgLeft
             Richeditcontrol1.Document.Sections(0).Margins.Top = xMgTop
             Richeditcontrol1.Document.Sections(0).Margins.Right = xMgRight
             Richeditcontrol1.Document.Sections(0).Margins.Bottom = xMgBottom
 
-            Dim u As Integer = Richeditcontrol1.Views.PrintLayoutView.PageCount
+            Dim xPaginas As Integer = Richeditcontrol1.Views.PrintLayoutView.PageCount
             Dim t As New DevExpress.XtraRichEdit.Commands.StartOfDocumentCommand(Richeditcontrol1)
             ' The copy walks the pages as the view shows them, so the caret is first moved to the
             ' start of the document.
@@ -216,14 +216,14 @@ Partial Public Class FrmEscritos_Nuevo
                     i += 1
 
                     ' The check keeps an empty section from being added after the last page.
-                    If i < u Then
+                    If i < xPaginas Then
                         RichEditControl2.Document.AppendSection()
                         RichEditControl2.Document.Sections(RichEditControl2.Document.Sections.Count - 1).Page.PaperKind = Richeditcontrol1.Document.Sections(0).Page.PaperKind
                     End If
 
                 End While
             Else
-                ' Advances two pages per pass to copy pages 1, 3, 5... With u = 5, i goes 0, 2, 4
+                ' Advances two pages per pass to copy pages 1, 3, 5... With xPaginas = 5, i goes 0, 2, 4
                 ' and then stops at 6 without a trailing section.
                 If xTipoImpresion = "impares" Then
                     While range.End.ToInt() <> r.End.ToInt()
@@ -242,7 +242,7 @@ Partial Public Class FrmEscritos_Nuevo
 
                         i += 2
 
-                        If i < u Then
+                        If i < xPaginas Then
                             RichEditControl2.Document.AppendSection()
                             RichEditControl2.Document.Sections(RichEditControl2.Document.Sections.Count - 1).Page.PaperKind = Richeditcontrol1.Document.Sections(0).Page.PaperKind
                         Else
@@ -250,8 +250,8 @@ Partial Public Class FrmEscritos_Nuevo
                         End If
                     End While
                 Else
-                    If xTipoImpresion = "pares" AndAlso u > 1 Then
-                        ' Starts on page 2 and copies 2, 4, 6... With u = 5, pages 2 and 4 are
+                    If xTipoImpresion = "pares" AndAlso xPaginas > 1 Then
+                        ' Starts on page 2 and copies 2, 4, 6... With xPaginas = 5, pages 2 and 4 are
                         ' copied and the loop exits at i = 5.
                         i = 1
                         While range.End.ToInt() <> r.End.ToInt()
@@ -282,7 +282,7 @@ Partial Public Class FrmEscritos_Nuevo
 
                             i += 2
 
-                            If i < u Then
+                            If i < xPaginas Then
                                 RichEditControl2.Document.AppendSection()
                             Else
                                 Exit While
